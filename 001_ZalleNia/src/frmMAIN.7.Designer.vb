@@ -1,0 +1,80 @@
+Namespace ZalleNia
+Partial Class frmMAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txto2WA_RH As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2WT_RH As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2WA_Watercontent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2WT_Watercontent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2WA_Temp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2WT_Temp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2WA_Actualairflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2WT_Actualairflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl44 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl41 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl39 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtoWA_Enthalpy As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWT_Enthalpy As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWA_RH As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWT_RH As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWA_Watercontent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWT_Watercontent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWA_Temp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWT_Temp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWA_Actualairflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWT_Actualairflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWA_Airflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoWT_Airflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents panOutputDataSummer As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txto2ZT_Condens As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Heatrecowet As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Heatrecowet As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Heatrecodry As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Heatrecodry As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Efficiencywet As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Efficiencywet As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Efficiencydry As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Efficiencydry As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Pressdrop As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Pressdrop As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Airvelocity As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Airvelocity As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Enthalpy As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Enthalpy As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_RH As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_RH As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Watercontent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Watercontent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Temp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Temp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZA_Actualairflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txto2ZT_Actualairflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl42 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl43 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl40 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl38 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtoZA_Enthalpy As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZT_Enthalpy As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZA_RH As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZT_RH As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZA_Watercontent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZT_Watercontent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZA_Temp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZT_Temp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZA_Actualairflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZT_Actualairflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZA_Airflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtoZT_Airflow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents panOutputDataUnits As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl67 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl65 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl63 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl61 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl59 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl57 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl55 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl51 As DevExpress.XtraEditors.LabelControl
+
+End Class
+End Namespace

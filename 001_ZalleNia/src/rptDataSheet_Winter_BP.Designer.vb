@@ -1,0 +1,1772 @@
+Namespace ZalleNia
+Partial Class rptDataSheet_Winter_BP
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'NOTE: The following procedure is required by the report designer
+    'It can be modified using the report designer.
+    'Do not modify using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptDataSheet_Winter_BP))
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.XrLblExchanger_Height = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel36 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel32 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblExchanger_OpeningHeight = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel34 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel22 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel20 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel18 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblExchanger_Total_With = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel9 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel23 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblExchanger_Width = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel21 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel16 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel17 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblExchanger_Length = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel19 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblExchanger_Bypass_With = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel33 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel31 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel30 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel29 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel27 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel25 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel28 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel26 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblNorm308_Capacity = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel24 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblNorm308_Efficiency = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrPictureBox4 = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.XrLabel12 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblExchanger_QuantityAndSizes = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblExchanger_Quantity = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel10 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel14 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblTotalPrice = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel13 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblTotalWeight = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel11 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel8 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblBarometricPressure = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTable2 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow8 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell43 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell44 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell45 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell48 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow9 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell49 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell50 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell51 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell54 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow21 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell122 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell123 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell11 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow10 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell55 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell56 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell57 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell60 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow11 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell61 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell62 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell63 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell66 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow12 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell67 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell68 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell69 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell72 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow13 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell73 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell74 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell75 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell78 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow14 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell79 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell80 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell81 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell84 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow15 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell85 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell86 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell87 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell90 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow22 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell16 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell128 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell129 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell23 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow16 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell91 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell92 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell93 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell96 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow17 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell97 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell98 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell99 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell102 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow18 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell103 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell104 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell105 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell108 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow19 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell109 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell110 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell111 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell114 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow20 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell115 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell116 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell117 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell120 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow23 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell_PressDiffOnDP = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell10 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell17 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell22 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTable1 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow1 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell1 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell2 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell3 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell6 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow2 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell7 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell8 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell9 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell12 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow3 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell13 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell14 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell15 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell18 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow4 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell19 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell20 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell21 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell24 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow5 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell25 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell26 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell27 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell30 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow6 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell31 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell32 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell33 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell36 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow7 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell37 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell38 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell39 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell42 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
+        Me.XrPictureBox1 = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.XrPictureBox2 = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.XrLblExchanger_Type = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel7 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel6 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel5 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel4 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel3 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.PageFooter = New DevExpress.XtraReports.UI.PageFooterBand()
+        Me.XrLblProgramName = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblFileVersion = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblSoftwareVersion = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblLicensedTo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLblDateTimeStamp = New DevExpress.XtraReports.UI.XRLabel()
+        CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLblExchanger_Height, Me.XrLabel36, Me.XrLabel32, Me.XrLblExchanger_OpeningHeight, Me.XrLabel34, Me.XrLabel22, Me.XrLabel20, Me.XrLabel18, Me.XrLblExchanger_Total_With, Me.XrLabel9, Me.XrLabel23, Me.XrLblExchanger_Width, Me.XrLabel21, Me.XrLabel16, Me.XrLabel17, Me.XrLblExchanger_Length, Me.XrLabel19, Me.XrLblExchanger_Bypass_With, Me.XrLabel33, Me.XrLabel31, Me.XrLabel30, Me.XrLabel29, Me.XrLabel27, Me.XrLabel25, Me.XrLabel28, Me.XrLabel26, Me.XrLblNorm308_Capacity, Me.XrLabel24, Me.XrLblNorm308_Efficiency, Me.XrPictureBox4, Me.XrLabel12, Me.XrLblExchanger_QuantityAndSizes, Me.XrLblExchanger_Quantity, Me.XrLabel10, Me.XrLabel14, Me.XrLblTotalPrice, Me.XrLabel13, Me.XrLblTotalWeight, Me.XrLabel11, Me.XrLabel8, Me.XrLblBarometricPressure, Me.XrTable2, Me.XrTable1})
+        Me.Detail.HeightF = 730.1666!
+        Me.Detail.Name = "Detail"
+        Me.Detail.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.Detail.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLblExchanger_Height
+        '
+        Me.XrLblExchanger_Height.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblExchanger_Height.LocationFloat = New DevExpress.Utils.PointFloat(408.2916!, 605.7703!)
+        Me.XrLblExchanger_Height.Name = "XrLblExchanger_Height"
+        Me.XrLblExchanger_Height.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_Height.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_Height.SizeF = New System.Drawing.SizeF(55.25006!, 19.87494!)
+        Me.XrLblExchanger_Height.StylePriority.UseFont = False
+        Me.XrLblExchanger_Height.Text = "-"
+        '
+        'XrLabel36
+        '
+        Me.XrLabel36.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel36.LocationFloat = New DevExpress.Utils.PointFloat(463.5416!, 665.3956!)
+        Me.XrLabel36.Name = "XrLabel36"
+        Me.XrLabel36.NavigateUrl = "www.vendor.example"
+        Me.XrLabel36.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel36.SizeF = New System.Drawing.SizeF(35.41663!, 19.875!)
+        Me.XrLabel36.StylePriority.UseFont = False
+        Me.XrLabel36.Text = "mm"
+        '
+        'XrLabel32
+        '
+        Me.XrLabel32.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel32.LocationFloat = New DevExpress.Utils.PointFloat(338.5417!, 685.2708!)
+        Me.XrLabel32.Name = "XrLabel32"
+        Me.XrLabel32.NavigateUrl = "www.vendor.example"
+        Me.XrLabel32.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel32.SizeF = New System.Drawing.SizeF(69.74988!, 19.875!)
+        Me.XrLabel32.StylePriority.UseFont = False
+        Me.XrLabel32.StylePriority.UseTextAlignment = False
+        Me.XrLabel32.Text = "D ="
+        Me.XrLabel32.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLblExchanger_OpeningHeight
+        '
+        Me.XrLblExchanger_OpeningHeight.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblExchanger_OpeningHeight.LocationFloat = New DevExpress.Utils.PointFloat(408.2916!, 685.2706!)
+        Me.XrLblExchanger_OpeningHeight.Name = "XrLblExchanger_OpeningHeight"
+        Me.XrLblExchanger_OpeningHeight.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_OpeningHeight.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_OpeningHeight.SizeF = New System.Drawing.SizeF(55.25006!, 19.875!)
+        Me.XrLblExchanger_OpeningHeight.StylePriority.UseFont = False
+        Me.XrLblExchanger_OpeningHeight.Text = "-"
+        '
+        'XrLabel34
+        '
+        Me.XrLabel34.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel34.LocationFloat = New DevExpress.Utils.PointFloat(463.5416!, 685.2706!)
+        Me.XrLabel34.Name = "XrLabel34"
+        Me.XrLabel34.NavigateUrl = "www.vendor.example"
+        Me.XrLabel34.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel34.SizeF = New System.Drawing.SizeF(35.41669!, 19.875!)
+        Me.XrLabel34.StylePriority.UseFont = False
+        Me.XrLabel34.Text = "mm"
+        '
+        'XrLabel22
+        '
+        Me.XrLabel22.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel22.LocationFloat = New DevExpress.Utils.PointFloat(463.5415!, 645.5205!)
+        Me.XrLabel22.Name = "XrLabel22"
+        Me.XrLabel22.NavigateUrl = "www.vendor.example"
+        Me.XrLabel22.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel22.SizeF = New System.Drawing.SizeF(35.41663!, 19.875!)
+        Me.XrLabel22.StylePriority.UseFont = False
+        Me.XrLabel22.Text = "mm"
+        '
+        'XrLabel20
+        '
+        Me.XrLabel20.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel20.LocationFloat = New DevExpress.Utils.PointFloat(463.5415!, 625.6455!)
+        Me.XrLabel20.Name = "XrLabel20"
+        Me.XrLabel20.NavigateUrl = "www.vendor.example"
+        Me.XrLabel20.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel20.SizeF = New System.Drawing.SizeF(35.41663!, 19.875!)
+        Me.XrLabel20.StylePriority.UseFont = False
+        Me.XrLabel20.Text = "mm"
+        '
+        'XrLabel18
+        '
+        Me.XrLabel18.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel18.LocationFloat = New DevExpress.Utils.PointFloat(463.5415!, 605.7705!)
+        Me.XrLabel18.Name = "XrLabel18"
+        Me.XrLabel18.NavigateUrl = "www.vendor.example"
+        Me.XrLabel18.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel18.SizeF = New System.Drawing.SizeF(35.41663!, 19.875!)
+        Me.XrLabel18.StylePriority.UseFont = False
+        Me.XrLabel18.Text = "mm"
+        '
+        'XrLblExchanger_Total_With
+        '
+        Me.XrLblExchanger_Total_With.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblExchanger_Total_With.LocationFloat = New DevExpress.Utils.PointFloat(408.2916!, 665.3952!)
+        Me.XrLblExchanger_Total_With.Name = "XrLblExchanger_Total_With"
+        Me.XrLblExchanger_Total_With.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_Total_With.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_Total_With.SizeF = New System.Drawing.SizeF(55.25003!, 19.875!)
+        Me.XrLblExchanger_Total_With.StylePriority.UseFont = False
+        Me.XrLblExchanger_Total_With.Text = "-"
+        '
+        'XrLabel9
+        '
+        Me.XrLabel9.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel9.LocationFloat = New DevExpress.Utils.PointFloat(463.5415!, 585.8954!)
+        Me.XrLabel9.Name = "XrLabel9"
+        Me.XrLabel9.NavigateUrl = "www.vendor.example"
+        Me.XrLabel9.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel9.SizeF = New System.Drawing.SizeF(35.41663!, 19.875!)
+        Me.XrLabel9.StylePriority.UseFont = False
+        Me.XrLabel9.Text = "mm"
+        '
+        'XrLabel23
+        '
+        Me.XrLabel23.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel23.LocationFloat = New DevExpress.Utils.PointFloat(338.5416!, 645.5205!)
+        Me.XrLabel23.Name = "XrLabel23"
+        Me.XrLabel23.NavigateUrl = "www.vendor.example"
+        Me.XrLabel23.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel23.SizeF = New System.Drawing.SizeF(69.74988!, 19.875!)
+        Me.XrLabel23.StylePriority.UseFont = False
+        Me.XrLabel23.StylePriority.UseTextAlignment = False
+        Me.XrLabel23.Text = "C1 ="
+        Me.XrLabel23.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLblExchanger_Width
+        '
+        Me.XrLblExchanger_Width.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblExchanger_Width.LocationFloat = New DevExpress.Utils.PointFloat(408.2916!, 625.6452!)
+        Me.XrLblExchanger_Width.Name = "XrLblExchanger_Width"
+        Me.XrLblExchanger_Width.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_Width.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_Width.SizeF = New System.Drawing.SizeF(55.25006!, 19.875!)
+        Me.XrLblExchanger_Width.StylePriority.UseFont = False
+        Me.XrLblExchanger_Width.Text = "-"
+        '
+        'XrLabel21
+        '
+        Me.XrLabel21.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel21.LocationFloat = New DevExpress.Utils.PointFloat(338.5416!, 625.6455!)
+        Me.XrLabel21.Name = "XrLabel21"
+        Me.XrLabel21.NavigateUrl = "www.vendor.example"
+        Me.XrLabel21.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel21.SizeF = New System.Drawing.SizeF(69.74988!, 19.875!)
+        Me.XrLabel21.StylePriority.UseFont = False
+        Me.XrLabel21.StylePriority.UseTextAlignment = False
+        Me.XrLabel21.Text = "C ="
+        Me.XrLabel21.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLabel16
+        '
+        Me.XrLabel16.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrLabel16.LocationFloat = New DevExpress.Utils.PointFloat(338.5418!, 566.0203!)
+        Me.XrLabel16.Name = "XrLabel16"
+        Me.XrLabel16.NavigateUrl = "www.vendor.example"
+        Me.XrLabel16.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel16.SizeF = New System.Drawing.SizeF(158.2915!, 19.87494!)
+        Me.XrLabel16.StylePriority.UseFont = False
+        Me.XrLabel16.Text = "Dimensions"
+        '
+        'XrLabel17
+        '
+        Me.XrLabel17.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel17.LocationFloat = New DevExpress.Utils.PointFloat(338.5416!, 585.8955!)
+        Me.XrLabel17.Name = "XrLabel17"
+        Me.XrLabel17.NavigateUrl = "www.vendor.example"
+        Me.XrLabel17.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel17.SizeF = New System.Drawing.SizeF(69.74988!, 19.875!)
+        Me.XrLabel17.StylePriority.UseFont = False
+        Me.XrLabel17.StylePriority.UseTextAlignment = False
+        Me.XrLabel17.Text = "A ="
+        Me.XrLabel17.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLblExchanger_Length
+        '
+        Me.XrLblExchanger_Length.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblExchanger_Length.LocationFloat = New DevExpress.Utils.PointFloat(408.2916!, 585.8952!)
+        Me.XrLblExchanger_Length.Name = "XrLblExchanger_Length"
+        Me.XrLblExchanger_Length.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_Length.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_Length.SizeF = New System.Drawing.SizeF(55.25006!, 19.875!)
+        Me.XrLblExchanger_Length.StylePriority.UseFont = False
+        Me.XrLblExchanger_Length.Text = "-"
+        '
+        'XrLabel19
+        '
+        Me.XrLabel19.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel19.LocationFloat = New DevExpress.Utils.PointFloat(338.5416!, 605.7706!)
+        Me.XrLabel19.Name = "XrLabel19"
+        Me.XrLabel19.NavigateUrl = "www.vendor.example"
+        Me.XrLabel19.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel19.SizeF = New System.Drawing.SizeF(69.74988!, 19.875!)
+        Me.XrLabel19.StylePriority.UseFont = False
+        Me.XrLabel19.StylePriority.UseTextAlignment = False
+        Me.XrLabel19.Text = "B ="
+        Me.XrLabel19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLblExchanger_Bypass_With
+        '
+        Me.XrLblExchanger_Bypass_With.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblExchanger_Bypass_With.LocationFloat = New DevExpress.Utils.PointFloat(408.2916!, 645.5203!)
+        Me.XrLblExchanger_Bypass_With.Name = "XrLblExchanger_Bypass_With"
+        Me.XrLblExchanger_Bypass_With.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_Bypass_With.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_Bypass_With.SizeF = New System.Drawing.SizeF(55.25003!, 19.875!)
+        Me.XrLblExchanger_Bypass_With.StylePriority.UseFont = False
+        Me.XrLblExchanger_Bypass_With.Text = "-"
+        '
+        'XrLabel33
+        '
+        Me.XrLabel33.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel33.LocationFloat = New DevExpress.Utils.PointFloat(338.5418!, 665.3956!)
+        Me.XrLabel33.Name = "XrLabel33"
+        Me.XrLabel33.NavigateUrl = "www.vendor.example"
+        Me.XrLabel33.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel33.SizeF = New System.Drawing.SizeF(69.74985!, 19.875!)
+        Me.XrLabel33.StylePriority.UseFont = False
+        Me.XrLabel33.StylePriority.UseTextAlignment = False
+        Me.XrLabel33.Text = "C+C1 ="
+        Me.XrLabel33.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLabel31
+        '
+        Me.XrLabel31.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel31.ForeColor = System.Drawing.Color.DarkRed
+        Me.XrLabel31.LocationFloat = New DevExpress.Utils.PointFloat(221.875!, 605.7705!)
+        Me.XrLabel31.Name = "XrLabel31"
+        Me.XrLabel31.NavigateUrl = "www.vendor.example"
+        Me.XrLabel31.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel31.SizeF = New System.Drawing.SizeF(69.79164!, 19.875!)
+        Me.XrLabel31.StylePriority.UseFont = False
+        Me.XrLabel31.StylePriority.UseForeColor = False
+        Me.XrLabel31.Text = "EURO"
+        Me.XrLabel31.Visible = False
+        '
+        'XrLabel30
+        '
+        Me.XrLabel30.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel30.LocationFloat = New DevExpress.Utils.PointFloat(221.875!, 585.8954!)
+        Me.XrLabel30.Name = "XrLabel30"
+        Me.XrLabel30.NavigateUrl = "www.vendor.example"
+        Me.XrLabel30.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel30.SizeF = New System.Drawing.SizeF(47.91663!, 19.875!)
+        Me.XrLabel30.StylePriority.UseFont = False
+        Me.XrLabel30.Text = "kg"
+        '
+        'XrLabel29
+        '
+        Me.XrLabel29.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel29.LocationFloat = New DevExpress.Utils.PointFloat(221.875!, 566.0204!)
+        Me.XrLabel29.Name = "XrLabel29"
+        Me.XrLabel29.NavigateUrl = "www.vendor.example"
+        Me.XrLabel29.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel29.SizeF = New System.Drawing.SizeF(47.91663!, 19.875!)
+        Me.XrLabel29.StylePriority.UseFont = False
+        Me.XrLabel29.Text = "hPa"
+        '
+        'XrLabel27
+        '
+        Me.XrLabel27.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel27.LocationFloat = New DevExpress.Utils.PointFloat(221.875!, 669.6456!)
+        Me.XrLabel27.Name = "XrLabel27"
+        Me.XrLabel27.NavigateUrl = "www.vendor.example"
+        Me.XrLabel27.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel27.SizeF = New System.Drawing.SizeF(47.91663!, 19.875!)
+        Me.XrLabel27.StylePriority.UseFont = False
+        Me.XrLabel27.Text = "kW"
+        '
+        'XrLabel25
+        '
+        Me.XrLabel25.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel25.LocationFloat = New DevExpress.Utils.PointFloat(221.875!, 689.5205!)
+        Me.XrLabel25.Name = "XrLabel25"
+        Me.XrLabel25.NavigateUrl = "www.vendor.example"
+        Me.XrLabel25.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel25.SizeF = New System.Drawing.SizeF(47.91663!, 19.875!)
+        Me.XrLabel25.StylePriority.UseFont = False
+        Me.XrLabel25.Text = "%"
+        '
+        'XrLabel28
+        '
+        Me.XrLabel28.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrLabel28.LocationFloat = New DevExpress.Utils.PointFloat(3.178914E-05!, 649.7708!)
+        Me.XrLabel28.Name = "XrLabel28"
+        Me.XrLabel28.NavigateUrl = "www.vendor.example"
+        Me.XrLabel28.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel28.SizeF = New System.Drawing.SizeF(153.125!, 19.875!)
+        Me.XrLabel28.StylePriority.UseFont = False
+        Me.XrLabel28.Text = "NEN-EN 308"
+        '
+        'XrLabel26
+        '
+        Me.XrLabel26.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel26.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 669.6458!)
+        Me.XrLabel26.Name = "XrLabel26"
+        Me.XrLabel26.NavigateUrl = "www.vendor.example"
+        Me.XrLabel26.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel26.SizeF = New System.Drawing.SizeF(153.125!, 19.875!)
+        Me.XrLabel26.StylePriority.UseFont = False
+        Me.XrLabel26.Text = "Capacity [Qhrs]"
+        '
+        'XrLblNorm308_Capacity
+        '
+        Me.XrLblNorm308_Capacity.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblNorm308_Capacity.LocationFloat = New DevExpress.Utils.PointFloat(153.125!, 669.6458!)
+        Me.XrLblNorm308_Capacity.Name = "XrLblNorm308_Capacity"
+        Me.XrLblNorm308_Capacity.NavigateUrl = "www.vendor.example"
+        Me.XrLblNorm308_Capacity.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblNorm308_Capacity.SizeF = New System.Drawing.SizeF(68.75003!, 19.875!)
+        Me.XrLblNorm308_Capacity.StylePriority.UseFont = False
+        Me.XrLblNorm308_Capacity.Text = "-"
+        '
+        'XrLabel24
+        '
+        Me.XrLabel24.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel24.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 689.5208!)
+        Me.XrLabel24.Name = "XrLabel24"
+        Me.XrLabel24.NavigateUrl = "www.vendor.example"
+        Me.XrLabel24.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel24.SizeF = New System.Drawing.SizeF(153.125!, 19.875!)
+        Me.XrLabel24.StylePriority.UseFont = False
+        Me.XrLabel24.Text = "Energy efficiency [ηe]"
+        '
+        'XrLblNorm308_Efficiency
+        '
+        Me.XrLblNorm308_Efficiency.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblNorm308_Efficiency.LocationFloat = New DevExpress.Utils.PointFloat(153.125!, 689.5208!)
+        Me.XrLblNorm308_Efficiency.Name = "XrLblNorm308_Efficiency"
+        Me.XrLblNorm308_Efficiency.NavigateUrl = "www.vendor.example"
+        Me.XrLblNorm308_Efficiency.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblNorm308_Efficiency.SizeF = New System.Drawing.SizeF(68.75003!, 19.875!)
+        Me.XrLblNorm308_Efficiency.StylePriority.UseFont = False
+        Me.XrLblNorm308_Efficiency.Text = "-"
+        '
+        'XrPictureBox4
+        '
+        Me.XrPictureBox4.Image = CType(resources.GetObject("XrPictureBox4.Image"), System.Drawing.Image)
+        Me.XrPictureBox4.LocationFloat = New DevExpress.Utils.PointFloat(502.0416!, 538.4999!)
+        Me.XrPictureBox4.Name = "XrPictureBox4"
+        Me.XrPictureBox4.SizeF = New System.Drawing.SizeF(248.9584!, 191.6667!)
+        Me.XrPictureBox4.Sizing = DevExpress.XtraPrinting.ImageSizeMode.StretchImage
+        '
+        'XrLabel12
+        '
+        Me.XrLabel12.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel12.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 538.4999!)
+        Me.XrLabel12.Name = "XrLabel12"
+        Me.XrLabel12.NavigateUrl = "www.vendor.example"
+        Me.XrLabel12.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel12.SizeF = New System.Drawing.SizeF(153.125!, 19.875!)
+        Me.XrLabel12.StylePriority.UseFont = False
+        Me.XrLabel12.Text = "Module sizes in mm"
+        '
+        'XrLblExchanger_QuantityAndSizes
+        '
+        Me.XrLblExchanger_QuantityAndSizes.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblExchanger_QuantityAndSizes.LocationFloat = New DevExpress.Utils.PointFloat(153.1249!, 538.4999!)
+        Me.XrLblExchanger_QuantityAndSizes.Name = "XrLblExchanger_QuantityAndSizes"
+        Me.XrLblExchanger_QuantityAndSizes.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_QuantityAndSizes.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_QuantityAndSizes.SizeF = New System.Drawing.SizeF(345.8333!, 19.875!)
+        Me.XrLblExchanger_QuantityAndSizes.StylePriority.UseFont = False
+        Me.XrLblExchanger_QuantityAndSizes.Text = "-"
+        '
+        'XrLblExchanger_Quantity
+        '
+        Me.XrLblExchanger_Quantity.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblExchanger_Quantity.LocationFloat = New DevExpress.Utils.PointFloat(153.1249!, 518.6249!)
+        Me.XrLblExchanger_Quantity.Name = "XrLblExchanger_Quantity"
+        Me.XrLblExchanger_Quantity.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_Quantity.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_Quantity.SizeF = New System.Drawing.SizeF(68.75003!, 19.875!)
+        Me.XrLblExchanger_Quantity.StylePriority.UseFont = False
+        Me.XrLblExchanger_Quantity.Text = "-"
+        '
+        'XrLabel10
+        '
+        Me.XrLabel10.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel10.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 518.6249!)
+        Me.XrLabel10.Name = "XrLabel10"
+        Me.XrLabel10.NavigateUrl = "www.vendor.example"
+        Me.XrLabel10.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel10.SizeF = New System.Drawing.SizeF(153.125!, 19.875!)
+        Me.XrLabel10.StylePriority.UseFont = False
+        Me.XrLabel10.Text = "Module quantity"
+        '
+        'XrLabel14
+        '
+        Me.XrLabel14.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrLabel14.LocationFloat = New DevExpress.Utils.PointFloat(403.1249!, 6.791687!)
+        Me.XrLabel14.Name = "XrLabel14"
+        Me.XrLabel14.NavigateUrl = "www.vendor.example"
+        Me.XrLabel14.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel14.SizeF = New System.Drawing.SizeF(68.75!, 19.875!)
+        Me.XrLabel14.StylePriority.UseFont = False
+        Me.XrLabel14.Text = "WINTER"
+        '
+        'XrLblTotalPrice
+        '
+        Me.XrLblTotalPrice.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblTotalPrice.ForeColor = System.Drawing.Color.DarkRed
+        Me.XrLblTotalPrice.LocationFloat = New DevExpress.Utils.PointFloat(153.125!, 605.7708!)
+        Me.XrLblTotalPrice.Name = "XrLblTotalPrice"
+        Me.XrLblTotalPrice.NavigateUrl = "www.vendor.example"
+        Me.XrLblTotalPrice.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblTotalPrice.SizeF = New System.Drawing.SizeF(68.75003!, 19.87494!)
+        Me.XrLblTotalPrice.StylePriority.UseFont = False
+        Me.XrLblTotalPrice.StylePriority.UseForeColor = False
+        Me.XrLblTotalPrice.Text = "-"
+        Me.XrLblTotalPrice.Visible = False
+        '
+        'XrLabel13
+        '
+        Me.XrLabel13.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel13.ForeColor = System.Drawing.Color.DarkRed
+        Me.XrLabel13.LocationFloat = New DevExpress.Utils.PointFloat(3.178914E-05!, 605.7708!)
+        Me.XrLabel13.Name = "XrLabel13"
+        Me.XrLabel13.NavigateUrl = "www.vendor.example"
+        Me.XrLabel13.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel13.SizeF = New System.Drawing.SizeF(153.125!, 19.875!)
+        Me.XrLabel13.StylePriority.UseFont = False
+        Me.XrLabel13.StylePriority.UseForeColor = False
+        Me.XrLabel13.Text = "Total price"
+        Me.XrLabel13.Visible = False
+        '
+        'XrLblTotalWeight
+        '
+        Me.XrLblTotalWeight.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblTotalWeight.LocationFloat = New DevExpress.Utils.PointFloat(153.125!, 585.8958!)
+        Me.XrLblTotalWeight.Name = "XrLblTotalWeight"
+        Me.XrLblTotalWeight.NavigateUrl = "www.vendor.example"
+        Me.XrLblTotalWeight.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblTotalWeight.SizeF = New System.Drawing.SizeF(68.75003!, 19.87494!)
+        Me.XrLblTotalWeight.StylePriority.UseFont = False
+        Me.XrLblTotalWeight.Text = "-"
+        '
+        'XrLabel11
+        '
+        Me.XrLabel11.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel11.LocationFloat = New DevExpress.Utils.PointFloat(3.178914E-05!, 585.8958!)
+        Me.XrLabel11.Name = "XrLabel11"
+        Me.XrLabel11.NavigateUrl = "www.vendor.example"
+        Me.XrLabel11.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel11.SizeF = New System.Drawing.SizeF(153.125!, 19.87494!)
+        Me.XrLabel11.StylePriority.UseFont = False
+        Me.XrLabel11.Text = "Total weight"
+        '
+        'XrLabel8
+        '
+        Me.XrLabel8.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel8.LocationFloat = New DevExpress.Utils.PointFloat(3.178914E-05!, 566.0208!)
+        Me.XrLabel8.Name = "XrLabel8"
+        Me.XrLabel8.NavigateUrl = "www.vendor.example"
+        Me.XrLabel8.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel8.SizeF = New System.Drawing.SizeF(153.125!, 19.875!)
+        Me.XrLabel8.StylePriority.UseFont = False
+        Me.XrLabel8.Text = "Barometric pressure"
+        '
+        'XrLblBarometricPressure
+        '
+        Me.XrLblBarometricPressure.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLblBarometricPressure.LocationFloat = New DevExpress.Utils.PointFloat(153.125!, 566.0208!)
+        Me.XrLblBarometricPressure.Name = "XrLblBarometricPressure"
+        Me.XrLblBarometricPressure.NavigateUrl = "www.vendor.example"
+        Me.XrLblBarometricPressure.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblBarometricPressure.SizeF = New System.Drawing.SizeF(68.75003!, 19.87494!)
+        Me.XrLblBarometricPressure.StylePriority.UseFont = False
+        Me.XrLblBarometricPressure.Text = "-"
+        '
+        'XrTable2
+        '
+        Me.XrTable2.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!)
+        Me.XrTable2.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 177.0833!)
+        Me.XrTable2.Name = "XrTable2"
+        Me.XrTable2.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow8, Me.XrTableRow9, Me.XrTableRow21, Me.XrTableRow10, Me.XrTableRow11, Me.XrTableRow12, Me.XrTableRow13, Me.XrTableRow14, Me.XrTableRow15, Me.XrTableRow22, Me.XrTableRow16, Me.XrTableRow17, Me.XrTableRow18, Me.XrTableRow19, Me.XrTableRow20, Me.XrTableRow23})
+        Me.XrTable2.SizeF = New System.Drawing.SizeF(751.0!, 320.0!)
+        Me.XrTable2.StylePriority.UseFont = False
+        '
+        'XrTableRow8
+        '
+        Me.XrTableRow8.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell43, Me.XrTableCell44, Me.XrTableCell45, Me.XrTableCell48})
+        Me.XrTableRow8.Name = "XrTableRow8"
+        Me.XrTableRow8.Weight = 1.0R
+        '
+        'XrTableCell43
+        '
+        Me.XrTableCell43.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrTableCell43.Name = "XrTableCell43"
+        Me.XrTableCell43.StylePriority.UseFont = False
+        Me.XrTableCell43.Text = "OUTLET CONDITIONS"
+        Me.XrTableCell43.Weight = 3.4895832426813667R
+        '
+        'XrTableCell44
+        '
+        Me.XrTableCell44.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrTableCell44.Name = "XrTableCell44"
+        Me.XrTableCell44.StylePriority.UseFont = False
+        Me.XrTableCell44.StylePriority.UseTextAlignment = False
+        Me.XrTableCell44.Text = "Supply"
+        Me.XrTableCell44.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell44.Weight = 0.8854168031356183R
+        '
+        'XrTableCell45
+        '
+        Me.XrTableCell45.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrTableCell45.Name = "XrTableCell45"
+        Me.XrTableCell45.StylePriority.UseFont = False
+        Me.XrTableCell45.StylePriority.UseTextAlignment = False
+        Me.XrTableCell45.Text = "Exhaust"
+        Me.XrTableCell45.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell45.Weight = 0.8645830637478793R
+        '
+        'XrTableCell48
+        '
+        Me.XrTableCell48.Name = "XrTableCell48"
+        Me.XrTableCell48.Text = "-"
+        Me.XrTableCell48.Weight = 2.270416280083574R
+        '
+        'XrTableRow9
+        '
+        Me.XrTableRow9.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell49, Me.XrTableCell50, Me.XrTableCell51, Me.XrTableCell54})
+        Me.XrTableRow9.Name = "XrTableRow9"
+        Me.XrTableRow9.Weight = 1.0R
+        '
+        'XrTableCell49
+        '
+        Me.XrTableCell49.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!)
+        Me.XrTableCell49.Name = "XrTableCell49"
+        Me.XrTableCell49.StylePriority.UseFont = False
+        Me.XrTableCell49.Text = "ACTUAL AIRFLOW"
+        Me.XrTableCell49.Weight = 3.4895832426813667R
+        '
+        'XrTableCell50
+        '
+        Me.XrTableCell50.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell50.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!)
+        Me.XrTableCell50.Name = "XrTableCell50"
+        Me.XrTableCell50.StylePriority.UseBackColor = False
+        Me.XrTableCell50.StylePriority.UseFont = False
+        Me.XrTableCell50.StylePriority.UseTextAlignment = False
+        Me.XrTableCell50.Text = "-"
+        Me.XrTableCell50.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell50.Weight = 0.8854168031356183R
+        '
+        'XrTableCell51
+        '
+        Me.XrTableCell51.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell51.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!)
+        Me.XrTableCell51.Name = "XrTableCell51"
+        Me.XrTableCell51.StylePriority.UseBackColor = False
+        Me.XrTableCell51.StylePriority.UseFont = False
+        Me.XrTableCell51.StylePriority.UseTextAlignment = False
+        Me.XrTableCell51.Text = "-"
+        Me.XrTableCell51.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell51.Weight = 0.8645830637478793R
+        '
+        'XrTableCell54
+        '
+        Me.XrTableCell54.Name = "XrTableCell54"
+        Me.XrTableCell54.Text = "m³/h"
+        Me.XrTableCell54.Weight = 2.270416280083574R
+        '
+        'XrTableRow21
+        '
+        Me.XrTableRow21.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell4, Me.XrTableCell122, Me.XrTableCell123, Me.XrTableCell11})
+        Me.XrTableRow21.Name = "XrTableRow21"
+        Me.XrTableRow21.Weight = 1.0R
+        '
+        'XrTableCell4
+        '
+        Me.XrTableCell4.Name = "XrTableCell4"
+        Me.XrTableCell4.Text = "ACTUAL AIR MASS FLOW"
+        Me.XrTableCell4.Weight = 3.48958293750561R
+        '
+        'XrTableCell122
+        '
+        Me.XrTableCell122.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell122.Name = "XrTableCell122"
+        Me.XrTableCell122.StylePriority.UseBackColor = False
+        Me.XrTableCell122.StylePriority.UseTextAlignment = False
+        Me.XrTableCell122.Text = "-"
+        Me.XrTableCell122.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.XrTableCell122.Weight = 0.8854171083113748R
+        '
+        'XrTableCell123
+        '
+        Me.XrTableCell123.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell123.Name = "XrTableCell123"
+        Me.XrTableCell123.StylePriority.UseBackColor = False
+        Me.XrTableCell123.StylePriority.UseTextAlignment = False
+        Me.XrTableCell123.Text = "-"
+        Me.XrTableCell123.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.XrTableCell123.Weight = 0.8645830637478793R
+        '
+        'XrTableCell11
+        '
+        Me.XrTableCell11.Name = "XrTableCell11"
+        Me.XrTableCell11.Text = "kg/h"
+        Me.XrTableCell11.Weight = 2.270416280083574R
+        '
+        'XrTableRow10
+        '
+        Me.XrTableRow10.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell55, Me.XrTableCell56, Me.XrTableCell57, Me.XrTableCell60})
+        Me.XrTableRow10.Name = "XrTableRow10"
+        Me.XrTableRow10.Weight = 1.0R
+        '
+        'XrTableCell55
+        '
+        Me.XrTableCell55.Name = "XrTableCell55"
+        Me.XrTableCell55.Text = "TEMPERATURE"
+        Me.XrTableCell55.Weight = 3.48958293750561R
+        '
+        'XrTableCell56
+        '
+        Me.XrTableCell56.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell56.Name = "XrTableCell56"
+        Me.XrTableCell56.StylePriority.UseBackColor = False
+        Me.XrTableCell56.StylePriority.UseTextAlignment = False
+        Me.XrTableCell56.Text = "-"
+        Me.XrTableCell56.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell56.Weight = 0.8854171083113748R
+        '
+        'XrTableCell57
+        '
+        Me.XrTableCell57.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell57.Name = "XrTableCell57"
+        Me.XrTableCell57.StylePriority.UseBackColor = False
+        Me.XrTableCell57.StylePriority.UseTextAlignment = False
+        Me.XrTableCell57.Text = "-"
+        Me.XrTableCell57.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell57.Weight = 0.8645830637478793R
+        '
+        'XrTableCell60
+        '
+        Me.XrTableCell60.Name = "XrTableCell60"
+        Me.XrTableCell60.Text = "°C"
+        Me.XrTableCell60.Weight = 2.270416280083574R
+        '
+        'XrTableRow11
+        '
+        Me.XrTableRow11.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell61, Me.XrTableCell62, Me.XrTableCell63, Me.XrTableCell66})
+        Me.XrTableRow11.Name = "XrTableRow11"
+        Me.XrTableRow11.Weight = 1.0R
+        '
+        'XrTableCell61
+        '
+        Me.XrTableCell61.Name = "XrTableCell61"
+        Me.XrTableCell61.Text = "ABSOLUTE HUMIDITY "
+        Me.XrTableCell61.Weight = 3.4895826323298538R
+        '
+        'XrTableCell62
+        '
+        Me.XrTableCell62.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell62.Name = "XrTableCell62"
+        Me.XrTableCell62.StylePriority.UseBackColor = False
+        Me.XrTableCell62.StylePriority.UseTextAlignment = False
+        Me.XrTableCell62.Text = "-"
+        Me.XrTableCell62.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell62.Weight = 0.8854180238386442R
+        '
+        'XrTableCell63
+        '
+        Me.XrTableCell63.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell63.Name = "XrTableCell63"
+        Me.XrTableCell63.StylePriority.UseBackColor = False
+        Me.XrTableCell63.StylePriority.UseTextAlignment = False
+        Me.XrTableCell63.Text = "-"
+        Me.XrTableCell63.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell63.Weight = 0.8645824533963664R
+        '
+        'XrTableCell66
+        '
+        Me.XrTableCell66.Name = "XrTableCell66"
+        Me.XrTableCell66.Text = "g/kg"
+        Me.XrTableCell66.Weight = 2.270416280083574R
+        '
+        'XrTableRow12
+        '
+        Me.XrTableRow12.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell67, Me.XrTableCell68, Me.XrTableCell69, Me.XrTableCell72})
+        Me.XrTableRow12.Name = "XrTableRow12"
+        Me.XrTableRow12.Weight = 1.0R
+        '
+        'XrTableCell67
+        '
+        Me.XrTableCell67.Name = "XrTableCell67"
+        Me.XrTableCell67.Text = "RELATIVE HUMIDITY"
+        Me.XrTableCell67.Weight = 3.4895826323298538R
+        '
+        'XrTableCell68
+        '
+        Me.XrTableCell68.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell68.Name = "XrTableCell68"
+        Me.XrTableCell68.StylePriority.UseBackColor = False
+        Me.XrTableCell68.StylePriority.UseTextAlignment = False
+        Me.XrTableCell68.Text = "-"
+        Me.XrTableCell68.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell68.Weight = 0.8854180238386442R
+        '
+        'XrTableCell69
+        '
+        Me.XrTableCell69.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell69.Name = "XrTableCell69"
+        Me.XrTableCell69.StylePriority.UseBackColor = False
+        Me.XrTableCell69.StylePriority.UseTextAlignment = False
+        Me.XrTableCell69.Text = "-"
+        Me.XrTableCell69.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell69.Weight = 0.8645824533963664R
+        '
+        'XrTableCell72
+        '
+        Me.XrTableCell72.Name = "XrTableCell72"
+        Me.XrTableCell72.Text = "%"
+        Me.XrTableCell72.Weight = 2.270416280083574R
+        '
+        'XrTableRow13
+        '
+        Me.XrTableRow13.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell73, Me.XrTableCell74, Me.XrTableCell75, Me.XrTableCell78})
+        Me.XrTableRow13.Name = "XrTableRow13"
+        Me.XrTableRow13.Weight = 1.0R
+        '
+        'XrTableCell73
+        '
+        Me.XrTableCell73.Name = "XrTableCell73"
+        Me.XrTableCell73.Text = "ENTHALPY"
+        Me.XrTableCell73.Weight = 3.4895826323298538R
+        '
+        'XrTableCell74
+        '
+        Me.XrTableCell74.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell74.Name = "XrTableCell74"
+        Me.XrTableCell74.StylePriority.UseBackColor = False
+        Me.XrTableCell74.StylePriority.UseTextAlignment = False
+        Me.XrTableCell74.Text = "-"
+        Me.XrTableCell74.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell74.Weight = 0.8854180238386442R
+        '
+        'XrTableCell75
+        '
+        Me.XrTableCell75.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell75.Name = "XrTableCell75"
+        Me.XrTableCell75.StylePriority.UseBackColor = False
+        Me.XrTableCell75.StylePriority.UseTextAlignment = False
+        Me.XrTableCell75.Text = "-"
+        Me.XrTableCell75.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell75.Weight = 0.8645824533963664R
+        '
+        'XrTableCell78
+        '
+        Me.XrTableCell78.Name = "XrTableCell78"
+        Me.XrTableCell78.Text = "kJ/kg"
+        Me.XrTableCell78.Weight = 2.270416280083574R
+        '
+        'XrTableRow14
+        '
+        Me.XrTableRow14.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell79, Me.XrTableCell80, Me.XrTableCell81, Me.XrTableCell84})
+        Me.XrTableRow14.Name = "XrTableRow14"
+        Me.XrTableRow14.Weight = 1.0R
+        '
+        'XrTableCell79
+        '
+        Me.XrTableCell79.Name = "XrTableCell79"
+        Me.XrTableCell79.Text = "VELOCITY FACE"
+        Me.XrTableCell79.Weight = 3.4895826323298538R
+        '
+        'XrTableCell80
+        '
+        Me.XrTableCell80.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell80.Name = "XrTableCell80"
+        Me.XrTableCell80.StylePriority.UseBackColor = False
+        Me.XrTableCell80.StylePriority.UseTextAlignment = False
+        Me.XrTableCell80.Text = "-"
+        Me.XrTableCell80.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell80.Weight = 0.8854180238386442R
+        '
+        'XrTableCell81
+        '
+        Me.XrTableCell81.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell81.Name = "XrTableCell81"
+        Me.XrTableCell81.StylePriority.UseBackColor = False
+        Me.XrTableCell81.StylePriority.UseTextAlignment = False
+        Me.XrTableCell81.Text = "-"
+        Me.XrTableCell81.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell81.Weight = 0.8645824533963664R
+        '
+        'XrTableCell84
+        '
+        Me.XrTableCell84.Name = "XrTableCell84"
+        Me.XrTableCell84.Text = "m/s"
+        Me.XrTableCell84.Weight = 2.270416280083574R
+        '
+        'XrTableRow15
+        '
+        Me.XrTableRow15.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell85, Me.XrTableCell86, Me.XrTableCell87, Me.XrTableCell90})
+        Me.XrTableRow15.Name = "XrTableRow15"
+        Me.XrTableRow15.Weight = 1.0R
+        '
+        'XrTableCell85
+        '
+        Me.XrTableCell85.Name = "XrTableCell85"
+        Me.XrTableCell85.Text = "PRESSURE DROP"
+        Me.XrTableCell85.Weight = 3.4895826323298538R
+        '
+        'XrTableCell86
+        '
+        Me.XrTableCell86.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell86.Name = "XrTableCell86"
+        Me.XrTableCell86.StylePriority.UseBackColor = False
+        Me.XrTableCell86.StylePriority.UseTextAlignment = False
+        Me.XrTableCell86.Text = "-"
+        Me.XrTableCell86.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell86.Weight = 0.8854180238386442R
+        '
+        'XrTableCell87
+        '
+        Me.XrTableCell87.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell87.Name = "XrTableCell87"
+        Me.XrTableCell87.StylePriority.UseBackColor = False
+        Me.XrTableCell87.StylePriority.UseTextAlignment = False
+        Me.XrTableCell87.Text = "-"
+        Me.XrTableCell87.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell87.Weight = 0.8645824533963664R
+        '
+        'XrTableCell90
+        '
+        Me.XrTableCell90.Name = "XrTableCell90"
+        Me.XrTableCell90.Text = "Pa"
+        Me.XrTableCell90.Weight = 2.270416280083574R
+        '
+        'XrTableRow22
+        '
+        Me.XrTableRow22.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell16, Me.XrTableCell128, Me.XrTableCell129, Me.XrTableCell23})
+        Me.XrTableRow22.Name = "XrTableRow22"
+        Me.XrTableRow22.Weight = 1.0R
+        '
+        'XrTableCell16
+        '
+        Me.XrTableCell16.Name = "XrTableCell16"
+        Me.XrTableCell16.Text = "STANDARD PRESSURE DROP"
+        Me.XrTableCell16.Weight = 3.4895826323298538R
+        '
+        'XrTableCell128
+        '
+        Me.XrTableCell128.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell128.Name = "XrTableCell128"
+        Me.XrTableCell128.StylePriority.UseBackColor = False
+        Me.XrTableCell128.StylePriority.UseTextAlignment = False
+        Me.XrTableCell128.Text = "-"
+        Me.XrTableCell128.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.XrTableCell128.Weight = 0.8854180238386442R
+        '
+        'XrTableCell129
+        '
+        Me.XrTableCell129.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell129.Name = "XrTableCell129"
+        Me.XrTableCell129.StylePriority.UseBackColor = False
+        Me.XrTableCell129.StylePriority.UseTextAlignment = False
+        Me.XrTableCell129.Text = "-"
+        Me.XrTableCell129.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.XrTableCell129.Weight = 0.8645824533963664R
+        '
+        'XrTableCell23
+        '
+        Me.XrTableCell23.Name = "XrTableCell23"
+        Me.XrTableCell23.Text = "Pa"
+        Me.XrTableCell23.Weight = 2.270416280083574R
+        '
+        'XrTableRow16
+        '
+        Me.XrTableRow16.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell91, Me.XrTableCell92, Me.XrTableCell93, Me.XrTableCell96})
+        Me.XrTableRow16.Name = "XrTableRow16"
+        Me.XrTableRow16.Weight = 1.0R
+        '
+        'XrTableCell91
+        '
+        Me.XrTableCell91.Name = "XrTableCell91"
+        Me.XrTableCell91.Text = "TEMPERATURE EFFICIENCY, DRY"
+        Me.XrTableCell91.Weight = 3.4895826323298538R
+        '
+        'XrTableCell92
+        '
+        Me.XrTableCell92.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell92.Name = "XrTableCell92"
+        Me.XrTableCell92.StylePriority.UseBackColor = False
+        Me.XrTableCell92.StylePriority.UseTextAlignment = False
+        Me.XrTableCell92.Text = "-"
+        Me.XrTableCell92.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell92.Weight = 0.8854180238386442R
+        '
+        'XrTableCell93
+        '
+        Me.XrTableCell93.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell93.Name = "XrTableCell93"
+        Me.XrTableCell93.StylePriority.UseBackColor = False
+        Me.XrTableCell93.StylePriority.UseTextAlignment = False
+        Me.XrTableCell93.Text = "-"
+        Me.XrTableCell93.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell93.Weight = 0.8645824533963664R
+        '
+        'XrTableCell96
+        '
+        Me.XrTableCell96.Name = "XrTableCell96"
+        Me.XrTableCell96.Text = "%"
+        Me.XrTableCell96.Weight = 2.270416280083574R
+        '
+        'XrTableRow17
+        '
+        Me.XrTableRow17.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell97, Me.XrTableCell98, Me.XrTableCell99, Me.XrTableCell102})
+        Me.XrTableRow17.Name = "XrTableRow17"
+        Me.XrTableRow17.Weight = 1.0R
+        '
+        'XrTableCell97
+        '
+        Me.XrTableCell97.Name = "XrTableCell97"
+        Me.XrTableCell97.Text = "TEMPERATURE EFFICIENCY, WET"
+        Me.XrTableCell97.Weight = 3.4895826323298538R
+        '
+        'XrTableCell98
+        '
+        Me.XrTableCell98.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell98.Name = "XrTableCell98"
+        Me.XrTableCell98.StylePriority.UseBackColor = False
+        Me.XrTableCell98.StylePriority.UseTextAlignment = False
+        Me.XrTableCell98.Text = "-"
+        Me.XrTableCell98.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell98.Weight = 0.8854180238386442R
+        '
+        'XrTableCell99
+        '
+        Me.XrTableCell99.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell99.Name = "XrTableCell99"
+        Me.XrTableCell99.StylePriority.UseBackColor = False
+        Me.XrTableCell99.StylePriority.UseTextAlignment = False
+        Me.XrTableCell99.Text = "-"
+        Me.XrTableCell99.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell99.Weight = 0.8645824533963664R
+        '
+        'XrTableCell102
+        '
+        Me.XrTableCell102.Name = "XrTableCell102"
+        Me.XrTableCell102.Text = "%"
+        Me.XrTableCell102.Weight = 2.270416280083574R
+        '
+        'XrTableRow18
+        '
+        Me.XrTableRow18.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell103, Me.XrTableCell104, Me.XrTableCell105, Me.XrTableCell108})
+        Me.XrTableRow18.Name = "XrTableRow18"
+        Me.XrTableRow18.Weight = 1.0R
+        '
+        'XrTableCell103
+        '
+        Me.XrTableCell103.Name = "XrTableCell103"
+        Me.XrTableCell103.Text = "CAPACITY OF HEAT RECOVERY SYSTEM, DRY"
+        Me.XrTableCell103.Weight = 3.4895826323298538R
+        '
+        'XrTableCell104
+        '
+        Me.XrTableCell104.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell104.Name = "XrTableCell104"
+        Me.XrTableCell104.StylePriority.UseBackColor = False
+        Me.XrTableCell104.StylePriority.UseTextAlignment = False
+        Me.XrTableCell104.Text = "-"
+        Me.XrTableCell104.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell104.Weight = 0.8854180238386442R
+        '
+        'XrTableCell105
+        '
+        Me.XrTableCell105.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell105.Name = "XrTableCell105"
+        Me.XrTableCell105.StylePriority.UseBackColor = False
+        Me.XrTableCell105.StylePriority.UseTextAlignment = False
+        Me.XrTableCell105.Text = "-"
+        Me.XrTableCell105.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell105.Weight = 0.8645824533963664R
+        '
+        'XrTableCell108
+        '
+        Me.XrTableCell108.Name = "XrTableCell108"
+        Me.XrTableCell108.Text = "kW"
+        Me.XrTableCell108.Weight = 2.270416280083574R
+        '
+        'XrTableRow19
+        '
+        Me.XrTableRow19.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell109, Me.XrTableCell110, Me.XrTableCell111, Me.XrTableCell114})
+        Me.XrTableRow19.Name = "XrTableRow19"
+        Me.XrTableRow19.Weight = 1.0R
+        '
+        'XrTableCell109
+        '
+        Me.XrTableCell109.Name = "XrTableCell109"
+        Me.XrTableCell109.Text = "CAPACITY OF HEAT RECOVERY SYSTEM, WET"
+        Me.XrTableCell109.Weight = 3.4895826323298538R
+        '
+        'XrTableCell110
+        '
+        Me.XrTableCell110.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell110.Name = "XrTableCell110"
+        Me.XrTableCell110.StylePriority.UseBackColor = False
+        Me.XrTableCell110.StylePriority.UseTextAlignment = False
+        Me.XrTableCell110.Text = "-"
+        Me.XrTableCell110.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell110.Weight = 0.8854180238386442R
+        '
+        'XrTableCell111
+        '
+        Me.XrTableCell111.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell111.Name = "XrTableCell111"
+        Me.XrTableCell111.StylePriority.UseBackColor = False
+        Me.XrTableCell111.StylePriority.UseTextAlignment = False
+        Me.XrTableCell111.Text = "-"
+        Me.XrTableCell111.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell111.Weight = 0.8645824533963664R
+        '
+        'XrTableCell114
+        '
+        Me.XrTableCell114.Name = "XrTableCell114"
+        Me.XrTableCell114.Text = "kW"
+        Me.XrTableCell114.Weight = 2.270416280083574R
+        '
+        'XrTableRow20
+        '
+        Me.XrTableRow20.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell115, Me.XrTableCell116, Me.XrTableCell117, Me.XrTableCell120})
+        Me.XrTableRow20.Name = "XrTableRow20"
+        Me.XrTableRow20.Weight = 1.0R
+        '
+        'XrTableCell115
+        '
+        Me.XrTableCell115.Name = "XrTableCell115"
+        Me.XrTableCell115.Text = "CONDENSATION"
+        Me.XrTableCell115.Weight = 3.4895826323298538R
+        '
+        'XrTableCell116
+        '
+        Me.XrTableCell116.Name = "XrTableCell116"
+        Me.XrTableCell116.StylePriority.UseTextAlignment = False
+        Me.XrTableCell116.Text = " "
+        Me.XrTableCell116.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell116.Weight = 0.8854180238386442R
+        '
+        'XrTableCell117
+        '
+        Me.XrTableCell117.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell117.Name = "XrTableCell117"
+        Me.XrTableCell117.StylePriority.UseBackColor = False
+        Me.XrTableCell117.StylePriority.UseTextAlignment = False
+        Me.XrTableCell117.Text = "-"
+        Me.XrTableCell117.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell117.Weight = 0.8645824533963664R
+        '
+        'XrTableCell120
+        '
+        Me.XrTableCell120.Name = "XrTableCell120"
+        Me.XrTableCell120.Text = "kg/h"
+        Me.XrTableCell120.Weight = 2.270416280083574R
+        '
+        'XrTableRow23
+        '
+        Me.XrTableRow23.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell_PressDiffOnDP, Me.XrTableCell10, Me.XrTableCell17, Me.XrTableCell22})
+        Me.XrTableRow23.Name = "XrTableRow23"
+        Me.XrTableRow23.Weight = 1.0R
+        '
+        'XrTableCell_PressDiffOnDP
+        '
+        Me.XrTableCell_PressDiffOnDP.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrTableCell_PressDiffOnDP.Name = "XrTableCell_PressDiffOnDP"
+        Me.XrTableCell_PressDiffOnDP.StylePriority.UseFont = False
+        Me.XrTableCell_PressDiffOnDP.Text = "Influence of pressure difference on DP = 100 Pa"
+        Me.XrTableCell_PressDiffOnDP.Weight = 3.4895826323298538R
+        '
+        'XrTableCell10
+        '
+        Me.XrTableCell10.Name = "XrTableCell10"
+        Me.XrTableCell10.Weight = 0.8854180238386442R
+        '
+        'XrTableCell17
+        '
+        Me.XrTableCell17.Name = "XrTableCell17"
+        Me.XrTableCell17.Weight = 0.8645824533963664R
+        '
+        'XrTableCell22
+        '
+        Me.XrTableCell22.Name = "XrTableCell22"
+        Me.XrTableCell22.Weight = 2.270416280083574R
+        '
+        'XrTable1
+        '
+        Me.XrTable1.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!)
+        Me.XrTable1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 26.66667!)
+        Me.XrTable1.Name = "XrTable1"
+        Me.XrTable1.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow1, Me.XrTableRow2, Me.XrTableRow3, Me.XrTableRow4, Me.XrTableRow5, Me.XrTableRow6, Me.XrTableRow7})
+        Me.XrTable1.SizeF = New System.Drawing.SizeF(751.0!, 140.0!)
+        Me.XrTable1.StylePriority.UseFont = False
+        '
+        'XrTableRow1
+        '
+        Me.XrTableRow1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell1, Me.XrTableCell2, Me.XrTableCell3, Me.XrTableCell6})
+        Me.XrTableRow1.Name = "XrTableRow1"
+        Me.XrTableRow1.Weight = 1.0R
+        '
+        'XrTableCell1
+        '
+        Me.XrTableCell1.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrTableCell1.Name = "XrTableCell1"
+        Me.XrTableCell1.StylePriority.UseFont = False
+        Me.XrTableCell1.Text = "INLET CONDITIONS"
+        Me.XrTableCell1.Weight = 3.4895832426813667R
+        '
+        'XrTableCell2
+        '
+        Me.XrTableCell2.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrTableCell2.Name = "XrTableCell2"
+        Me.XrTableCell2.StylePriority.UseFont = False
+        Me.XrTableCell2.StylePriority.UseTextAlignment = False
+        Me.XrTableCell2.Text = "Supply"
+        Me.XrTableCell2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell2.Weight = 0.8854168031356183R
+        '
+        'XrTableCell3
+        '
+        Me.XrTableCell3.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrTableCell3.Name = "XrTableCell3"
+        Me.XrTableCell3.StylePriority.UseFont = False
+        Me.XrTableCell3.StylePriority.UseTextAlignment = False
+        Me.XrTableCell3.Text = "Exhaust"
+        Me.XrTableCell3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell3.Weight = 0.8645830637478793R
+        '
+        'XrTableCell6
+        '
+        Me.XrTableCell6.Name = "XrTableCell6"
+        Me.XrTableCell6.Text = "-"
+        Me.XrTableCell6.Weight = 2.270416280083574R
+        '
+        'XrTableRow2
+        '
+        Me.XrTableRow2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell7, Me.XrTableCell8, Me.XrTableCell9, Me.XrTableCell12})
+        Me.XrTableRow2.Name = "XrTableRow2"
+        Me.XrTableRow2.Weight = 1.0R
+        '
+        'XrTableCell7
+        '
+        Me.XrTableCell7.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!)
+        Me.XrTableCell7.Name = "XrTableCell7"
+        Me.XrTableCell7.StylePriority.UseFont = False
+        Me.XrTableCell7.Text = "STANDARD AIRFLOW"
+        Me.XrTableCell7.Weight = 3.4895832426813667R
+        '
+        'XrTableCell8
+        '
+        Me.XrTableCell8.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell8.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!)
+        Me.XrTableCell8.Name = "XrTableCell8"
+        Me.XrTableCell8.StylePriority.UseBackColor = False
+        Me.XrTableCell8.StylePriority.UseFont = False
+        Me.XrTableCell8.StylePriority.UseTextAlignment = False
+        Me.XrTableCell8.Text = "-"
+        Me.XrTableCell8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell8.Weight = 0.8854168031356183R
+        '
+        'XrTableCell9
+        '
+        Me.XrTableCell9.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell9.Font = New DevExpress.Drawing.DXFont("Arial", 10.0!)
+        Me.XrTableCell9.Name = "XrTableCell9"
+        Me.XrTableCell9.StylePriority.UseBackColor = False
+        Me.XrTableCell9.StylePriority.UseFont = False
+        Me.XrTableCell9.StylePriority.UseTextAlignment = False
+        Me.XrTableCell9.Text = "-"
+        Me.XrTableCell9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell9.Weight = 0.8645830637478793R
+        '
+        'XrTableCell12
+        '
+        Me.XrTableCell12.Name = "XrTableCell12"
+        Me.XrTableCell12.Text = "m³/h"
+        Me.XrTableCell12.Weight = 2.270416280083574R
+        '
+        'XrTableRow3
+        '
+        Me.XrTableRow3.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell13, Me.XrTableCell14, Me.XrTableCell15, Me.XrTableCell18})
+        Me.XrTableRow3.Name = "XrTableRow3"
+        Me.XrTableRow3.Weight = 1.0R
+        '
+        'XrTableCell13
+        '
+        Me.XrTableCell13.Name = "XrTableCell13"
+        Me.XrTableCell13.Text = "ACTUAL AIRFLOW"
+        Me.XrTableCell13.Weight = 3.48958293750561R
+        '
+        'XrTableCell14
+        '
+        Me.XrTableCell14.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell14.Name = "XrTableCell14"
+        Me.XrTableCell14.StylePriority.UseBackColor = False
+        Me.XrTableCell14.StylePriority.UseTextAlignment = False
+        Me.XrTableCell14.Text = "-"
+        Me.XrTableCell14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell14.Weight = 0.8854171083113748R
+        '
+        'XrTableCell15
+        '
+        Me.XrTableCell15.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell15.Name = "XrTableCell15"
+        Me.XrTableCell15.StylePriority.UseBackColor = False
+        Me.XrTableCell15.StylePriority.UseTextAlignment = False
+        Me.XrTableCell15.Text = "-"
+        Me.XrTableCell15.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell15.Weight = 0.8645830637478793R
+        '
+        'XrTableCell18
+        '
+        Me.XrTableCell18.Name = "XrTableCell18"
+        Me.XrTableCell18.Text = "m³/h"
+        Me.XrTableCell18.Weight = 2.270416280083574R
+        '
+        'XrTableRow4
+        '
+        Me.XrTableRow4.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell19, Me.XrTableCell20, Me.XrTableCell21, Me.XrTableCell24})
+        Me.XrTableRow4.Name = "XrTableRow4"
+        Me.XrTableRow4.Weight = 1.0R
+        '
+        'XrTableCell19
+        '
+        Me.XrTableCell19.Name = "XrTableCell19"
+        Me.XrTableCell19.Text = "TEMPERATURE"
+        Me.XrTableCell19.Weight = 3.4895826323298538R
+        '
+        'XrTableCell20
+        '
+        Me.XrTableCell20.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell20.Name = "XrTableCell20"
+        Me.XrTableCell20.StylePriority.UseBackColor = False
+        Me.XrTableCell20.StylePriority.UseTextAlignment = False
+        Me.XrTableCell20.Text = "-"
+        Me.XrTableCell20.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell20.Weight = 0.8854180238386442R
+        '
+        'XrTableCell21
+        '
+        Me.XrTableCell21.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell21.Name = "XrTableCell21"
+        Me.XrTableCell21.StylePriority.UseBackColor = False
+        Me.XrTableCell21.StylePriority.UseTextAlignment = False
+        Me.XrTableCell21.Text = "-"
+        Me.XrTableCell21.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell21.Weight = 0.8645824533963664R
+        '
+        'XrTableCell24
+        '
+        Me.XrTableCell24.Name = "XrTableCell24"
+        Me.XrTableCell24.Text = "°C"
+        Me.XrTableCell24.Weight = 2.270416280083574R
+        '
+        'XrTableRow5
+        '
+        Me.XrTableRow5.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell25, Me.XrTableCell26, Me.XrTableCell27, Me.XrTableCell30})
+        Me.XrTableRow5.Name = "XrTableRow5"
+        Me.XrTableRow5.Weight = 1.0R
+        '
+        'XrTableCell25
+        '
+        Me.XrTableCell25.Name = "XrTableCell25"
+        Me.XrTableCell25.Text = "ABSOLUTE HUMIDITY "
+        Me.XrTableCell25.Weight = 3.4895826323298538R
+        '
+        'XrTableCell26
+        '
+        Me.XrTableCell26.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell26.Name = "XrTableCell26"
+        Me.XrTableCell26.StylePriority.UseBackColor = False
+        Me.XrTableCell26.StylePriority.UseTextAlignment = False
+        Me.XrTableCell26.Text = "-"
+        Me.XrTableCell26.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell26.Weight = 0.8854180238386442R
+        '
+        'XrTableCell27
+        '
+        Me.XrTableCell27.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell27.Name = "XrTableCell27"
+        Me.XrTableCell27.StylePriority.UseBackColor = False
+        Me.XrTableCell27.StylePriority.UseTextAlignment = False
+        Me.XrTableCell27.Text = "-"
+        Me.XrTableCell27.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell27.Weight = 0.8645824533963664R
+        '
+        'XrTableCell30
+        '
+        Me.XrTableCell30.Name = "XrTableCell30"
+        Me.XrTableCell30.Text = "g/kg"
+        Me.XrTableCell30.Weight = 2.270416280083574R
+        '
+        'XrTableRow6
+        '
+        Me.XrTableRow6.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell31, Me.XrTableCell32, Me.XrTableCell33, Me.XrTableCell36})
+        Me.XrTableRow6.Name = "XrTableRow6"
+        Me.XrTableRow6.Weight = 1.0R
+        '
+        'XrTableCell31
+        '
+        Me.XrTableCell31.Name = "XrTableCell31"
+        Me.XrTableCell31.Text = "RELATIVE HUMIDITY"
+        Me.XrTableCell31.Weight = 3.4895826323298538R
+        '
+        'XrTableCell32
+        '
+        Me.XrTableCell32.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell32.Name = "XrTableCell32"
+        Me.XrTableCell32.StylePriority.UseBackColor = False
+        Me.XrTableCell32.StylePriority.UseTextAlignment = False
+        Me.XrTableCell32.Text = "-"
+        Me.XrTableCell32.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell32.Weight = 0.8854180238386442R
+        '
+        'XrTableCell33
+        '
+        Me.XrTableCell33.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell33.Name = "XrTableCell33"
+        Me.XrTableCell33.StylePriority.UseBackColor = False
+        Me.XrTableCell33.StylePriority.UseTextAlignment = False
+        Me.XrTableCell33.Text = "-"
+        Me.XrTableCell33.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell33.Weight = 0.8645824533963664R
+        '
+        'XrTableCell36
+        '
+        Me.XrTableCell36.Name = "XrTableCell36"
+        Me.XrTableCell36.Text = "%"
+        Me.XrTableCell36.Weight = 2.270416280083574R
+        '
+        'XrTableRow7
+        '
+        Me.XrTableRow7.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell37, Me.XrTableCell38, Me.XrTableCell39, Me.XrTableCell42})
+        Me.XrTableRow7.Name = "XrTableRow7"
+        Me.XrTableRow7.Weight = 1.0R
+        '
+        'XrTableCell37
+        '
+        Me.XrTableCell37.Name = "XrTableCell37"
+        Me.XrTableCell37.Text = "ENTHALPY"
+        Me.XrTableCell37.Weight = 3.4895826323298538R
+        '
+        'XrTableCell38
+        '
+        Me.XrTableCell38.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell38.Name = "XrTableCell38"
+        Me.XrTableCell38.StylePriority.UseBackColor = False
+        Me.XrTableCell38.StylePriority.UseTextAlignment = False
+        Me.XrTableCell38.Text = "-"
+        Me.XrTableCell38.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell38.Weight = 0.8854180238386442R
+        '
+        'XrTableCell39
+        '
+        Me.XrTableCell39.BackColor = System.Drawing.Color.Silver
+        Me.XrTableCell39.Name = "XrTableCell39"
+        Me.XrTableCell39.StylePriority.UseBackColor = False
+        Me.XrTableCell39.StylePriority.UseTextAlignment = False
+        Me.XrTableCell39.Text = "-"
+        Me.XrTableCell39.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell39.Weight = 0.8645824533963664R
+        '
+        'XrTableCell42
+        '
+        Me.XrTableCell42.Name = "XrTableCell42"
+        Me.XrTableCell42.Text = "kJ/kg"
+        Me.XrTableCell42.Weight = 2.270416280083574R
+        '
+        'TopMargin
+        '
+        Me.TopMargin.HeightF = 51.0!
+        Me.TopMargin.Name = "TopMargin"
+        Me.TopMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.TopMargin.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'BottomMargin
+        '
+        Me.BottomMargin.HeightF = 26.04167!
+        Me.BottomMargin.Name = "BottomMargin"
+        Me.BottomMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.BottomMargin.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1, Me.XrPictureBox2, Me.XrLblExchanger_Type, Me.XrLabel7, Me.XrLabel6, Me.XrLabel5, Me.XrLabel4, Me.XrLabel3, Me.XrLabel1, Me.XrLabel2})
+        Me.ReportHeader.HeightF = 182.1667!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'XrPictureBox1
+        '
+        Me.XrPictureBox1.Image = CType(resources.GetObject("XrPictureBox1.Image"), System.Drawing.Image)
+        Me.XrPictureBox1.LocationFloat = New DevExpress.Utils.PointFloat(3.178914E-05!, 0.0!)
+        Me.XrPictureBox1.Name = "XrPictureBox1"
+        Me.XrPictureBox1.SizeF = New System.Drawing.SizeF(95.0!, 84.79166!)
+        Me.XrPictureBox1.Sizing = DevExpress.XtraPrinting.ImageSizeMode.StretchImage
+        '
+        'XrPictureBox2
+        '
+        Me.XrPictureBox2.Image = CType(resources.GetObject("XrPictureBox2.Image"), System.Drawing.Image)
+        Me.XrPictureBox2.LocationFloat = New DevExpress.Utils.PointFloat(558.9163!, 0.0!)
+        Me.XrPictureBox2.Name = "XrPictureBox2"
+        Me.XrPictureBox2.SizeF = New System.Drawing.SizeF(192.0836!, 77.625!)
+        '
+        'XrLblExchanger_Type
+        '
+        Me.XrLblExchanger_Type.Font = New DevExpress.Drawing.DXFont("Arial", 12.0!)
+        Me.XrLblExchanger_Type.LocationFloat = New DevExpress.Utils.PointFloat(389.5833!, 150.7501!)
+        Me.XrLblExchanger_Type.Name = "XrLblExchanger_Type"
+        Me.XrLblExchanger_Type.NavigateUrl = "www.vendor.example"
+        Me.XrLblExchanger_Type.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblExchanger_Type.SizeF = New System.Drawing.SizeF(361.4166!, 23.0!)
+        Me.XrLblExchanger_Type.StylePriority.UseFont = False
+        Me.XrLblExchanger_Type.Text = "type"
+        '
+        'XrLabel7
+        '
+        Me.XrLabel7.Font = New DevExpress.Drawing.DXFont("Arial", 12.0!)
+        Me.XrLabel7.LocationFloat = New DevExpress.Utils.PointFloat(338.5417!, 150.7501!)
+        Me.XrLabel7.Name = "XrLabel7"
+        Me.XrLabel7.NavigateUrl = "www.vendor.example"
+        Me.XrLabel7.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel7.SizeF = New System.Drawing.SizeF(51.04163!, 23.0!)
+        Me.XrLabel7.StylePriority.UseFont = False
+        Me.XrLabel7.Text = "Type:"
+        '
+        'XrLabel6
+        '
+        Me.XrLabel6.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel6.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 155.9584!)
+        Me.XrLabel6.Name = "XrLabel6"
+        Me.XrLabel6.NavigateUrl = "www.vendor.example"
+        Me.XrLabel6.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel6.SizeF = New System.Drawing.SizeF(198.9583!, 17.79167!)
+        Me.XrLabel6.StylePriority.UseFont = False
+        Me.XrLabel6.Text = "www.vendor.example"
+        '
+        'XrLabel5
+        '
+        Me.XrLabel5.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel5.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 138.1667!)
+        Me.XrLabel5.Name = "XrLabel5"
+        Me.XrLabel5.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel5.SizeF = New System.Drawing.SizeF(198.9583!, 17.79167!)
+        Me.XrLabel5.StylePriority.UseFont = False
+        Me.XrLabel5.Text = "Tel.: +31 000 000000"
+        '
+        'XrLabel4
+        '
+        Me.XrLabel4.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel4.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 120.375!)
+        Me.XrLabel4.Name = "XrLabel4"
+        Me.XrLabel4.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel4.SizeF = New System.Drawing.SizeF(198.9583!, 17.79167!)
+        Me.XrLabel4.StylePriority.UseFont = False
+        Me.XrLabel4.Text = "1234 AB Sampletown"
+        '
+        'XrLabel3
+        '
+        Me.XrLabel3.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.XrLabel3.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 102.5833!)
+        Me.XrLabel3.Name = "XrLabel3"
+        Me.XrLabel3.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel3.SizeF = New System.Drawing.SizeF(198.9583!, 17.79168!)
+        Me.XrLabel3.StylePriority.UseFont = False
+        Me.XrLabel3.Text = "PO Box 123"
+        '
+        'XrLabel1
+        '
+        Me.XrLabel1.Font = New DevExpress.Drawing.DXFont("Arial", 12.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrLabel1.LocationFloat = New DevExpress.Utils.PointFloat(338.5417!, 127.7501!)
+        Me.XrLabel1.Name = "XrLabel1"
+        Me.XrLabel1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel1.SizeF = New System.Drawing.SizeF(412.4583!, 22.99998!)
+        Me.XrLabel1.StylePriority.UseFont = False
+        Me.XrLabel1.Text = "COUNTERFLOW HEAT EXCHANGER DATA SHEET"
+        '
+        'XrLabel2
+        '
+        Me.XrLabel2.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.XrLabel2.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 84.79166!)
+        Me.XrLabel2.Name = "XrLabel2"
+        Me.XrLabel2.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel2.SizeF = New System.Drawing.SizeF(198.9583!, 17.79167!)
+        Me.XrLabel2.StylePriority.UseFont = False
+        Me.XrLabel2.Text = "Symetia HeatX"
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLblProgramName, Me.XrLblFileVersion, Me.XrLblSoftwareVersion, Me.XrLblLicensedTo, Me.XrLblDateTimeStamp})
+        Me.PageFooter.HeightF = 111.4583!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'XrLblProgramName
+        '
+        Me.XrLblProgramName.Font = New DevExpress.Drawing.DXFont("Arial", 8.0!)
+        Me.XrLblProgramName.ForeColor = System.Drawing.Color.DimGray
+        Me.XrLblProgramName.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 67.45834!)
+        Me.XrLblProgramName.Name = "XrLblProgramName"
+        Me.XrLblProgramName.NavigateUrl = "www.vendor.example"
+        Me.XrLblProgramName.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblProgramName.SizeF = New System.Drawing.SizeF(523.9583!, 14.66667!)
+        Me.XrLblProgramName.StylePriority.UseFont = False
+        Me.XrLblProgramName.StylePriority.UseForeColor = False
+        Me.XrLblProgramName.Text = "Program name"
+        '
+        'XrLblFileVersion
+        '
+        Me.XrLblFileVersion.Font = New DevExpress.Drawing.DXFont("Arial", 8.0!)
+        Me.XrLblFileVersion.ForeColor = System.Drawing.Color.DimGray
+        Me.XrLblFileVersion.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 96.79159!)
+        Me.XrLblFileVersion.Name = "XrLblFileVersion"
+        Me.XrLblFileVersion.NavigateUrl = "www.vendor.example"
+        Me.XrLblFileVersion.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblFileVersion.SizeF = New System.Drawing.SizeF(523.9583!, 14.66667!)
+        Me.XrLblFileVersion.StylePriority.UseFont = False
+        Me.XrLblFileVersion.StylePriority.UseForeColor = False
+        Me.XrLblFileVersion.Text = "File version"
+        '
+        'XrLblSoftwareVersion
+        '
+        Me.XrLblSoftwareVersion.Font = New DevExpress.Drawing.DXFont("Arial", 8.0!)
+        Me.XrLblSoftwareVersion.ForeColor = System.Drawing.Color.DimGray
+        Me.XrLblSoftwareVersion.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 82.12496!)
+        Me.XrLblSoftwareVersion.Name = "XrLblSoftwareVersion"
+        Me.XrLblSoftwareVersion.NavigateUrl = "www.vendor.example"
+        Me.XrLblSoftwareVersion.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblSoftwareVersion.SizeF = New System.Drawing.SizeF(523.9583!, 14.66667!)
+        Me.XrLblSoftwareVersion.StylePriority.UseFont = False
+        Me.XrLblSoftwareVersion.StylePriority.UseForeColor = False
+        Me.XrLblSoftwareVersion.Text = "Software version"
+        '
+        'XrLblLicensedTo
+        '
+        Me.XrLblLicensedTo.Font = New DevExpress.Drawing.DXFont("Arial", 8.0!)
+        Me.XrLblLicensedTo.ForeColor = System.Drawing.Color.DimGray
+        Me.XrLblLicensedTo.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 37.41658!)
+        Me.XrLblLicensedTo.Name = "XrLblLicensedTo"
+        Me.XrLblLicensedTo.NavigateUrl = "www.vendor.example"
+        Me.XrLblLicensedTo.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblLicensedTo.SizeF = New System.Drawing.SizeF(523.9583!, 14.66662!)
+        Me.XrLblLicensedTo.StylePriority.UseFont = False
+        Me.XrLblLicensedTo.StylePriority.UseForeColor = False
+        Me.XrLblLicensedTo.Text = "Software licensed to"
+        '
+        'XrLblDateTimeStamp
+        '
+        Me.XrLblDateTimeStamp.Font = New DevExpress.Drawing.DXFont("Arial", 8.0!)
+        Me.XrLblDateTimeStamp.ForeColor = System.Drawing.Color.DimGray
+        Me.XrLblDateTimeStamp.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 52.79172!)
+        Me.XrLblDateTimeStamp.Name = "XrLblDateTimeStamp"
+        Me.XrLblDateTimeStamp.NavigateUrl = "www.vendor.example"
+        Me.XrLblDateTimeStamp.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLblDateTimeStamp.SizeF = New System.Drawing.SizeF(523.9583!, 14.66662!)
+        Me.XrLblDateTimeStamp.StylePriority.UseFont = False
+        Me.XrLblDateTimeStamp.StylePriority.UseForeColor = False
+        Me.XrLblDateTimeStamp.Text = "date time stamp"
+        '
+        'rptDataSheet_Winter_BP
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin, Me.ReportHeader, Me.PageFooter})
+        Me.Margins = New DevExpress.Drawing.DXMargins(49.0!, 27.0!, 51.0!, 26.0!)
+        Me.PageHeight = 1169
+        Me.PageWidth = 827
+        Me.PaperKind = DevExpress.Drawing.Printing.DXPaperKind.A4
+        Me.ScriptLanguage = DevExpress.XtraReports.ScriptLanguage.VisualBasic
+        Me.Version = "14.1"
+        CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTable1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+End Class
+End Namespace
