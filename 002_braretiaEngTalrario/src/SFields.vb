@@ -131,7 +131,7 @@ Friend Class SFields
             End If
         End Set
     End Property
-    Public Function FieldsString(ByVal sFieldName As String) As String
+    Public Function FieldsString(Optional ByVal sFieldName As String = "") As String
         FieldsString = ""
         Try
             If sFieldName <> "" Then
@@ -182,7 +182,7 @@ Friend Class SFields
             Next
         End Get
     End Property
-    Public Property DataString(ByVal sType As String) As String
+    Public Property DataString(Optional ByVal sType As String = "") As String
         Get
             DataString = ""
             For Each oField As SField In mCol
