@@ -182,44 +182,25 @@ Friend Class CounterFlowWorker
             dBypDpa = CDbl(mPAR("BYPZETA")) * rhoz / 2 * dBypVel ^ 2
         End If
 
-        If iCirc = 1 Then
-            oData.OAirflowZL1 = dVz : oData.OAirflowAL1 = dVa
-            oData.OAirmassZL1 = dMz : oData.OAirmassAL1 = dMa
-            oData.OBaseSpwZL1 = rhoz : oData.OBaseSpwAL1 = rhoa
-            oData.OAirTleZL1 = tz : oData.OAirRfeZL1 = rfz : oData.OAirXgeZL1 = xz : oData.OAirEneZL1 = Enthalpy(tz, xz)
-            oData.OAirTleAL1 = ta : oData.OAirRfeAL1 = rfa : oData.OAirXgeAL1 = xa : oData.OAirEneAL1 = Enthalpy(ta, xa)
-            oData.OAirTlaZL1 = tza : oData.OAirRfaZL1 = RelHum(tza, xza, airPress) : oData.OAirXgaZL1 = xza : oData.OAirEnaZL1 = Enthalpy(tza, xza)
-            oData.OAirTlaAL1 = taa : oData.OAirRfaAL1 = RelHum(taa, xaa, airPress) : oData.OAirXgaAL1 = xaa : oData.OAirEnaAL1 = Enthalpy(taa, xaa)
-            oData.OVeloZL1 = vz : oData.OVeloAL1 = va
-            oData.ODpatZL1 = dpz : oData.ODpatAL1 = dpa
-            oData.ODpafZL1 = dpzWet : oData.ODpafAL1 = dpaWet
-            oData.OEtatZL1 = dEtatZ * 100 : oData.OEtatAL1 = dEtatA * 100
-            oData.OEtafZL1 = dEtafZ * 100 : oData.OEtafAL1 = dEtafA * 100
-            oData.OPTotZL1 = dQz : oData.OPLatZL1 = dLatZ : oData.OPSenZL1 = dQz - dLatZ
-            oData.OPTotAL1 = dQz : oData.OPLatAL1 = dLatA : oData.OPSenAL1 = dQz - dLatA
-            oData.OWater1 = dWater : oData.OWaterM1 = dWater
-            ' Supply inlet temperature at which the coldest plate (at the supply inlet, between
-            ' supply inlet and exhaust outlet) reaches the freezing temperature, dry exchange.
-            oData.OAirTfrz1 = (2 * CDbl(mPAR("FRZWALLTEMP")) - ta * (1 - dEtatA)) / (1 + dEtatA)
-            oData.OBypVelZL1 = dBypVel : oData.OBypDpaZL1 = dBypDpa
-        Else
-            oData.OAirflowZL2 = dVz : oData.OAirflowAL2 = dVa
-            oData.OAirmassZL2 = dMz : oData.OAirmassAL2 = dMa
-            oData.OBaseSpwZL2 = rhoz : oData.OBaseSpwAL2 = rhoa
-            oData.OAirTleZL2 = tz : oData.OAirRfeZL2 = rfz : oData.OAirXgeZL2 = xz : oData.OAirEneZL2 = Enthalpy(tz, xz)
-            oData.OAirTleAL2 = ta : oData.OAirRfeAL2 = rfa : oData.OAirXgeAL2 = xa : oData.OAirEneAL2 = Enthalpy(ta, xa)
-            oData.OAirTlaZL2 = tza : oData.OAirRfaZL2 = RelHum(tza, xza, airPress) : oData.OAirXgaZL2 = xza : oData.OAirEnaZL2 = Enthalpy(tza, xza)
-            oData.OAirTlaAL2 = taa : oData.OAirRfaAL2 = RelHum(taa, xaa, airPress) : oData.OAirXgaAL2 = xaa : oData.OAirEnaAL2 = Enthalpy(taa, xaa)
-            oData.OVeloZL2 = vz : oData.OVeloAL2 = va
-            oData.ODpatZL2 = dpz : oData.ODpatAL2 = dpa
-            oData.ODpafZL2 = dpzWet : oData.ODpafAL2 = dpaWet
-            oData.OEtatZL2 = dEtatZ * 100 : oData.OEtatAL2 = dEtatA * 100
-            oData.OEtafZL2 = dEtafZ * 100 : oData.OEtafAL2 = dEtafA * 100
-            oData.OPTotZL2 = dQz : oData.OPLatZL2 = dLatZ : oData.OPSenZL2 = dQz - dLatZ
-            oData.OPTotAL2 = dQz : oData.OPLatAL2 = dLatA : oData.OPSenAL2 = dQz - dLatA
-            oData.OWater2 = dWater : oData.OWaterM2 = dWater
-            oData.OBypVelZL2 = dBypVel : oData.OBypDpaZL2 = dBypDpa
-        End If
+        ' Each output goes to the dataset field of this name followed by the circuit number.
+        Dim oOut(,) As Object = { _
+            {"OAirflowZL", dVz}, {"OAirflowAL", dVa}, {"OAirmassZL", dMz}, {"OAirmassAL", dMa}, _
+            {"OBaseSpwZL", rhoz}, {"OBaseSpwAL", rhoa}, _
+            {"OAirTleZL", tz}, {"OAirRfeZL", rfz}, {"OAirXgeZL", xz}, {"OAirEneZL", Enthalpy(tz, xz)}, _
+            {"OAirTleAL", ta}, {"OAirRfeAL", rfa}, {"OAirXgeAL", xa}, {"OAirEneAL", Enthalpy(ta, xa)}, _
+            {"OAirTlaZL", tza}, {"OAirRfaZL", RelHum(tza, xza, airPress)}, {"OAirXgaZL", xza}, {"OAirEnaZL", Enthalpy(tza, xza)}, _
+            {"OAirTlaAL", taa}, {"OAirRfaAL", RelHum(taa, xaa, airPress)}, {"OAirXgaAL", xaa}, {"OAirEnaAL", Enthalpy(taa, xaa)}, _
+            {"OVeloZL", vz}, {"OVeloAL", va}, {"ODpatZL", dpz}, {"ODpatAL", dpa}, {"ODpafZL", dpzWet}, {"ODpafAL", dpaWet}, _
+            {"OEtatZL", dEtatZ * 100}, {"OEtatAL", dEtatA * 100}, {"OEtafZL", dEtafZ * 100}, {"OEtafAL", dEtafA * 100}, _
+            {"OPTotZL", dQz}, {"OPLatZL", dLatZ}, {"OPSenZL", dQz - dLatZ}, _
+            {"OPTotAL", dQz}, {"OPLatAL", dLatA}, {"OPSenAL", dQz - dLatA}, _
+            {"OWater", dWater}, {"OWaterM", dWater}, {"OBypVelZL", dBypVel}, {"OBypDpaZL", dBypDpa}}
+        For i As Integer = 0 To oOut.GetUpperBound(0)
+            GetType(IDataset).GetField(oOut(i, 0) & iCirc).SetValue(oData, CDbl(oOut(i, 1)))
+        Next
+        ' Supply inlet temperature at which the coldest plate (at the supply inlet, between supply
+        ' inlet and exhaust outlet) reaches the freezing temperature, dry exchange.
+        If iCirc = 1 Then oData.OAirTfrz1 = (2 * CDbl(mPAR("FRZWALLTEMP")) - ta * (1 - dEtatA)) / (1 + dEtatA)
         Return True
 
     End Function
