@@ -35,12 +35,6 @@ Partial Public Class frmMAIN
 
     Private _ProgramSettings As New Data_ProgramSettings
 
-    Enum Season
-        Winter
-        Summer
-        WinterSummer
-    End Enum
-
     Public Sub New()
 
         ' The flag stays set while InitializeComponent assigns designer values, so handlers that

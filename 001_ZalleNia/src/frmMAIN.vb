@@ -44,9 +44,9 @@ Partial Public Class frmMAIN
     ''' </summary>
     Private oInterface As braretia.Eng.Talrario.TalrarioEngine
     ' Property voor SecurityKey
-    Private ReadOnly Property SecurityKey As String
+    Private _SecurityKey As String
     ' Property voor DataPath
-    Private ReadOnly Property DataPath As String
+    Private _DataPath As String
 
 
 End Class
