@@ -1,0 +1,47 @@
+' Stand-in for DevExpress.XtraPrinting (printing system and the layout values the report designers set).
+' Own code written from the callers in 001_ZalleNia; not the vendor's library.
+Namespace DevExpress.XtraPrinting
+
+    ''' <summary>Commands of the preview window; the program names them only by number.</summary>
+    Public Enum PrintingSystemCommand
+        None = 0
+    End Enum
+
+    Public Enum CommandVisibility
+        None = 0
+        All = 1
+    End Enum
+
+    ''' <summary>Holds the visibility the program sets for each preview command.</summary>
+    Public Class PrintingSystemBase
+        Private ReadOnly _visibility As New Dictionary(Of PrintingSystemCommand, CommandVisibility)
+
+        Public Sub SetCommandVisibility(command As PrintingSystemCommand, visibility As CommandVisibility)
+            _visibility(command) = visibility
+        End Sub
+    End Class
+
+    Public Enum TextAlignment
+        TopLeft
+        TopCenter
+        MiddleCenter
+    End Enum
+
+    Public Enum ImageSizeMode
+        Normal
+        StretchImage
+    End Enum
+
+    ''' <summary>Inner spacing of a control, in units of Dpi per inch.</summary>
+    Public Structure PaddingInfo
+        Public Sub New(left As Integer, right As Integer, top As Integer, bottom As Integer, dpi As Single)
+            Me.Left = left : Me.Right = right : Me.Top = top : Me.Bottom = bottom : Me.Dpi = dpi
+        End Sub
+        Public Property Left As Integer
+        Public Property Right As Integer
+        Public Property Top As Integer
+        Public Property Bottom As Integer
+        Public Property Dpi As Single
+    End Structure
+
+End Namespace
