@@ -35,7 +35,9 @@ Module modCommon
 
             ' Same rows as the engine reads (PTBaseData): data from the third row, blank first
             ' cells skipped, "END" closes the list.
-            ' Kolommen: 1 Family, 2 Type, 3 DimA, 4 DimB, 5 DimC, 7 DimF
+            ' Kolommen: 1 Family, 2 Type, 3 DimA (plate length in air direction) = Lengte,
+            ' 4 DimB (plate height) = Hoogte, 7 DimF (opening height, as the engine's bypass uses it)
+            ' = OpeningsHoogte, 24 MaxWidth (max width of one exchanger) = MaxBreedte
             For iRow As Integer = 2 To 1000
                 If ("" & oWS.Cells(iRow, 0).Value) = "" Then Continue For
                 If oWS.Cells(iRow, 0).Value = "END" Then Exit For
@@ -44,7 +46,7 @@ Module modCommon
                     .WTWX_Type = oWS.Cells(iRow, 1).Value & "-" & oWS.Cells(iRow, 2).Value
                     .WTWX_Lengte = oWS.Cells(iRow, 3).Value
                     .WTWX_Hoogte = oWS.Cells(iRow, 4).Value
-                    .WTWX_MaxBreedte = oWS.Cells(iRow, 5).Value
+                    .WTWX_MaxBreedte = oWS.Cells(iRow, 24).Value
                     .WTWX_OpeningsHoogte = oWS.Cells(iRow, 7).Value
                 End With
                 ListWTWXTypes.Add(oType)

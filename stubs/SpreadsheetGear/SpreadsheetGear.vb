@@ -1,6 +1,7 @@
 ' Stand-in for SpreadsheetGear (the commercial spreadsheet component the engine reads its
 ' workbook with). Only the members the project calls: Factory.GetWorkbookSet, Workbooks.Open
-' with or without password, Worksheets(index) and Cells(row, column).Value, zero-based. It reads
+' with or without password, Worksheets(index) or Worksheets(name) (Nothing for an unknown name) and
+' Cells(row, column).Value, zero-based. It reads
 ' the real .xlsx through ExcelDataReader (password-protected workbooks too) and keeps the values:
 ' a number as Double, text as String, an empty cell as Nothing.
 Imports System.IO
@@ -29,6 +30,7 @@ Namespace SpreadsheetGear
 
     Public Interface IWorksheets
         Default ReadOnly Property Item(ByVal index As Integer) As IWorksheet
+        Default ReadOnly Property Item(ByVal name As String) As IWorksheet
     End Interface
 
     Public Interface IWorksheet
@@ -67,6 +69,7 @@ Namespace SpreadsheetGear
                             oRows.Add(oRow)
                         End While
                         oBook.Sheets.Add(New Range(oRows, 0, 0))
+                        oBook.Names.Add(oReader.Name)
                     Loop While oReader.NextResult()
                 End Using
             End Using
@@ -78,6 +81,7 @@ Namespace SpreadsheetGear
         Implements IWorkbook, IWorksheets
 
         Friend ReadOnly Sheets As New List(Of Range)
+        Friend ReadOnly Names As New List(Of String)
 
         Public ReadOnly Property Worksheets As IWorksheets Implements IWorkbook.Worksheets
             Get
@@ -88,6 +92,13 @@ Namespace SpreadsheetGear
         Default Public ReadOnly Property Item(ByVal index As Integer) As IWorksheet Implements IWorksheets.Item
             Get
                 Return Sheets(index)
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal name As String) As IWorksheet Implements IWorksheets.Item
+            Get
+                Dim iIndex As Integer = Names.FindIndex(Function(s) String.Equals(s, name, StringComparison.OrdinalIgnoreCase))
+                Return If(iIndex < 0, Nothing, Sheets(iIndex))
             End Get
         End Property
     End Class
