@@ -96,6 +96,7 @@ Namespace DevExpress.XtraEditors
                     AddHandler tile.Click, AddressOf Tile_Click
                     mTiles.Add(item, tile)
                     Controls.Add(tile)
+                    SizeTile(item)
                     StyleTile(item)
                 Next
             Next
@@ -108,11 +109,20 @@ Namespace DevExpress.XtraEditors
             Next
         End Sub
 
-        ''' <summary>Puts the size, text, image, colours and tooltip of a tile on its button.</summary>
-        Friend Sub StyleTile(item As TileItem)
+        ''' <summary>
+        ''' Sizes the button of a tile. Only when it is made or its ItemSize changes, so that the
+        ''' form's auto-scaling of the buttons stays.
+        ''' </summary>
+        Friend Sub SizeTile(item As TileItem)
             Dim tile As Button = Nothing
             If Not mTiles.TryGetValue(item, tile) Then Return
             tile.Size = New Size(If(item.ItemSize = TileItemSize.Wide, 2 * TileSide + 2 * TileGap, TileSide), TileSide)
+        End Sub
+
+        ''' <summary>Puts the text, image, colours and tooltip of a tile on its button.</summary>
+        Friend Sub StyleTile(item As TileItem)
+            Dim tile As Button = Nothing
+            If Not mTiles.TryGetValue(item, tile) Then Return
             Dim lines As New List(Of String)
             tile.Image = Nothing
             For Each element As TileItemElement In item.Elements
@@ -180,7 +190,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As TileItemSize)
                 mItemSize = value
-                Restyle()
+                Group?.Control?.SizeTile(Me)
             End Set
         End Property
 
