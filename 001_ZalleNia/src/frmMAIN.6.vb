@@ -157,6 +157,51 @@ Partial Public Class frmMAIN
         End Try
     End Function
 
+    ''' <summary>
+    ''' CREATE REPORT: previews the datasheet of the current results. Nothing is shown when
+    ''' TextToExchangerClass failed (it has shown its message then).
+    ''' </summary>
+    Private Sub tileShowOutput_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles tileShowOutput.ItemClick
+        Dim rpt As DevExpress.XtraReports.UI.XtraReport = CreateDataSheetReport()
+        If rpt Is Nothing Then Exit Sub
+        Dim pt As New DevExpress.XtraReports.UI.ReportPrintTool(rpt)
+        SetreportExportOptions(pt)
+        pt.ShowPreviewDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Picks the datasheet by exchanger type (the C_ sheets for TSK), season and bypass and hands
+    ''' it the report data from the result boxes. Returns Nothing when that data could not be made.
+    ''' </summary>
+    Private Function CreateDataSheetReport() As DevExpress.XtraReports.UI.XtraReport
+        Dim tmpExchanger As Data_ExchangerForReport = TextToExchangerClass()
+        If tmpExchanger Is Nothing Then Return Nothing
+
+        Dim rpt As Object
+        If tmpExchanger.Exchanger_Type = "TSK" Then
+            Select Case CalculateForSeason
+                Case Season.Winter
+                    If chkBypass.Checked Then rpt = New rptDataSheet_C_Winter_BP Else rpt = New rptDataSheet_C_Winter
+                Case Season.Summer
+                    If chkBypass.Checked Then rpt = New rptDataSheet_C_Summer_BP Else rpt = New rptDataSheet_C_Summer
+                Case Else
+                    If chkBypass.Checked Then rpt = New rptDataSheet_C_WinterSummer_BP Else rpt = New rptDataSheet_C_WinterSummer
+            End Select
+        Else
+            Select Case CalculateForSeason
+                Case Season.Winter
+                    If chkBypass.Checked Then rpt = New rptDataSheet_Winter_BP Else rpt = New rptDataSheet_Winter
+                Case Season.Summer
+                    If chkBypass.Checked Then rpt = New rptDataSheet_Summer_BP Else rpt = New rptDataSheet_Summer
+                Case Else
+                    If chkBypass.Checked Then rpt = New rptDataSheet_WinterSummer_BP Else rpt = New rptDataSheet_WinterSummer
+            End Select
+        End If
+        ' Every datasheet declares its own exchanger property, so it is set late-bound.
+        rpt.exchanger = tmpExchanger
+        Return rpt
+    End Function
+
     Private Sub ResetSomeItems()
         FlyoutPanel1.HidePopup()
         ' "NC" marks the EN 308 results as not calculated.

@@ -48,7 +48,7 @@ Partial Public Class rptDataSheet_C_Summer
     ''' Expects exchanger to be set before printing. If it is Nothing, the first member access
     ''' throws.
     ''' </summary>
-    Private Sub rptDataSheet_BeforePrint(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub rptDataSheet_BeforePrint(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
 
         ' Type and width are joined with " - " into one heading.
         XrLblExchanger_Type.Text = exchanger.Exchanger_Type & " - " & exchanger.Exchanger_Width.ToString

@@ -31,16 +31,5 @@ Partial Class rptDataSheet_C_Summer_BP
     Friend WithEvents XrTableCell20 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrPictureBox1 As DevExpress.XtraReports.UI.XRPictureBox
 
-    Private _exchanger As Object
-
-    Public Property exchanger() As Object
-        Get
-            Return _exchanger
-        End Get
-        Set(value As Object)
-            _exchanger = value
-        End Set
-    End Property
-
 End Class
 End Namespace

@@ -60,7 +60,7 @@ Partial Public Class rptDataSheet_C_Summer_BP
     Public Property exchanger As Object
 
     ' PRIVATE
-    Private Sub rptDataSheet_BeforePrint(sender As Object, e As CancelEventArgs)
+    Private Sub rptDataSheet_BeforePrint(sender As Object, e As CancelEventArgs) Handles Me.BeforePrint
 
         ' Runs just before printing and reads every value from exchanger, so exchanger must be set
         ' first; if it is Nothing, this first access fails. Because exchanger is typed Object,

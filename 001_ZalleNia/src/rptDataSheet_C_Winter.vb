@@ -34,7 +34,7 @@ Partial Public Class rptDataSheet_C_Winter
     ''' Declared without a type, so it is Object and every member read below is late-bound. A
     ''' misspelled or missing member only fails when the report prints.
     ''' </summary>
-    Private Sub rptDataSheet_BeforePrint(sender As Object, e As CancelEventArgs)
+    Private Sub rptDataSheet_BeforePrint(sender As Object, e As CancelEventArgs) Handles Me.BeforePrint
 
         With Me
             XrLblExchanger_Type.Text = exchanger.Exchanger_Type & " - " & exchanger.Exchanger_Width.ToString

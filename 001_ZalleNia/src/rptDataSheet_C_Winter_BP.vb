@@ -55,7 +55,7 @@ Partial Public Class rptDataSheet_C_Winter_BP
     ''' <summary>
     ''' Just prints the general datasheet
     ''' </summary>
-    Private Sub rptDataSheet_BeforePrint(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub rptDataSheet_BeforePrint(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
 
         ' Every field is read from the exchanger at print time, so it must be fully calculated
         ' before the report prints. The cancel flag is never set, so printing always goes ahead.

@@ -61,11 +61,13 @@ Partial Public Class rptDataSheet_Summer
     Friend WithEvents XrTableCell131 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell_PressDiffOnDP As DevExpress.XtraReports.UI.XRTableCell
 
+    Public Property exchanger As Object
+
     ''' <summary>
     ''' Runs before each print and overwrites every bound label and cell, so values always reflect
     ''' the current state of exchanger rather than any text set in the designer.
     ''' </summary>
-    Private Sub rptDataSheet_BeforePrint(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub rptDataSheet_BeforePrint(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
         XrLblExchanger_Type.Text = exchanger.Exchanger_Type & " - " & exchanger.Exchanger_Width.ToString
         ' InStr returns a position, converted here to Boolean, so any nonzero position counts as a
         ' match. The match is case-sensitive under the default Option Compare Binary, and "TST"

@@ -32,6 +32,5 @@ Partial Class rptDataSheet_Summer_BP
     Friend WithEvents XrTableCell15 As XRTableCell
     Friend WithEvents XrTableCell20 As XRTableCell
     Friend WithEvents XrPictureBox1 As XRPictureBox
-    Public Property exchanger As Object
 End Class
 End Namespace

@@ -68,7 +68,7 @@ Partial Public Class rptDataSheet_Summer_BP
     ''' Copies every value from exchanger onto the report controls. Set exchanger before this runs,
     ''' because member access on Nothing throws NullReferenceException.
     ''' </summary>
-    Private Sub rptDataSheet_BeforePrint(sender As Object, e As CancelEventArgs)
+    Private Sub rptDataSheet_BeforePrint(sender As Object, e As CancelEventArgs) Handles Me.BeforePrint
         '============================================================
         'Refresh datasheet with datas
         '============================================================

@@ -70,7 +70,7 @@ Partial Public Class rptDataSheet_Winter
     ''' Fills every field from exchanger just before the report renders, so exchanger must be set
     ''' before the report is printed or previewed.
     ''' </summary>
-    Private Sub rptDataSheet_BeforePrint(sender As Object, e As CancelEventArgs)
+    Private Sub rptDataSheet_BeforePrint(sender As Object, e As CancelEventArgs) Handles Me.BeforePrint
 
         'Label 'Main details about Heat Recovery Unit"
         XrLblExchanger_Type.Text = exchanger.Exchanger_Type & " - " & exchanger.Exchanger_Width.ToString

@@ -29,11 +29,5 @@ Partial Public Class rptDataSheet_Winter
     Friend WithEvents XrTableCell22 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrPictureBox1 As DevExpress.XtraReports.UI.XRPictureBox
 
-    ''' <summary>
-    ''' Typed as Object, so the compiler accepts any value here, and member access on it is
-    ''' late-bound, so a wrong type only fails at run time.
-    ''' </summary>
-    Public Property exchanger As Object
-
 End Class
 End Namespace

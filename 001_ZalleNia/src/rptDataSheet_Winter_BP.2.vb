@@ -55,7 +55,7 @@ Partial Public Class rptDataSheet_Winter_BP
     Friend WithEvents XrLblExchanger_Total_With As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLblExchanger_Width As DevExpress.XtraReports.UI.XRLabel
 
-    Private Sub rptDataSheet_BeforePrint(sender As Object, e As ComponentModel.CancelEventArgs)
+    Private Sub rptDataSheet_BeforePrint(sender As Object, e As ComponentModel.CancelEventArgs) Handles Me.BeforePrint
 
         ' Unit widths and bypass widths are joined into one caption, so both must already have a
         ' readable text form.

@@ -259,7 +259,6 @@ Namespace DevExpress.XtraReports.UI
 
     ''' <summary>Previews a report in a modal window.</summary>
     Public Class ReportPrintTool
-        Implements IDisposable
 
         Private ReadOnly _report As XtraReport
 
@@ -286,9 +285,6 @@ Namespace DevExpress.XtraReports.UI
                 frm.Controls.Add(txt)
                 frm.ShowDialog()
             End Using
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 
