@@ -25,32 +25,16 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRControlCollection
         Inherits System.Collections.ObjectModel.Collection(Of XRControl)
-
-        Private ReadOnly _owner As XRControl
-
-        Friend Sub New(owner As XRControl)
-            _owner = owner
-        End Sub
-
         Public Sub AddRange(controls As XRControl())
             For Each c As XRControl In controls
                 Add(c)
             Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As XRControl)
-            item.Parent = _owner
-            MyBase.InsertItem(index, item)
         End Sub
     End Class
 
     ''' <summary>A report element: position, size, looks, text and child controls.</summary>
     Public Class XRControl
         Inherits Component
-
-        Public Sub New()
-            Controls = New XRControlCollection(Me)
-        End Sub
 
         Public Property Name As String = ""
         Public Overridable Property Text As String = ""
@@ -65,8 +49,7 @@ Namespace DevExpress.XtraReports.UI
         Public Property TextAlignment As TextAlignment = TextAlignment.TopLeft
         Public Property NavigateUrl As String = ""
         Public ReadOnly Property StylePriority As New XRControlStyleProperties
-        Public ReadOnly Property Controls As XRControlCollection
-        Public Property Parent As XRControl
+        Public ReadOnly Property Controls As New XRControlCollection
 
         Public Property HeightF As Single
             Get
@@ -101,27 +84,16 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRTableCellCollection
         Inherits System.Collections.ObjectModel.Collection(Of XRTableCell)
-        Private ReadOnly _row As XRTableRow
-        Friend Sub New(row As XRTableRow)
-            _row = row
-        End Sub
         Public Sub AddRange(cells As XRTableCell())
             For Each c As XRTableCell In cells
                 Add(c)
             Next
         End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As XRTableCell)
-            item.Parent = _row
-            MyBase.InsertItem(index, item)
-        End Sub
     End Class
 
     Public Class XRTableRow
         Inherits XRControl
-        Public Sub New()
-            Cells = New XRTableCellCollection(Me)
-        End Sub
-        Public ReadOnly Property Cells As XRTableCellCollection
+        Public ReadOnly Property Cells As New XRTableCellCollection
         Public Property Weight As Double = 1.0
         Friend Overrides Function PrintedChildren() As IEnumerable(Of XRControl)
             Return Cells
@@ -130,28 +102,17 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRTableRowCollection
         Inherits System.Collections.ObjectModel.Collection(Of XRTableRow)
-        Private ReadOnly _table As XRTable
-        Friend Sub New(table As XRTable)
-            _table = table
-        End Sub
         Public Sub AddRange(rows As XRTableRow())
             For Each r As XRTableRow In rows
                 Add(r)
             Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As XRTableRow)
-            item.Parent = _table
-            MyBase.InsertItem(index, item)
         End Sub
     End Class
 
     Public Class XRTable
         Inherits XRControl
         Implements ISupportInitialize
-        Public Sub New()
-            Rows = New XRTableRowCollection(Me)
-        End Sub
-        Public ReadOnly Property Rows As XRTableRowCollection
+        Public ReadOnly Property Rows As New XRTableRowCollection
         Friend Overrides Function PrintedChildren() As IEnumerable(Of XRControl)
             Return Rows
         End Function
