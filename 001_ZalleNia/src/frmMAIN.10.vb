@@ -225,8 +225,26 @@ Partial Public Class frmMAIN
 #End Region  'Save, load and save to excel results
 
 #Region "Button management"
-    Private Sub btnBar_OpenTalrarioBase_Click(sender As Object, e As EventArgs) Handles btnBar_OpenTalrarioBase.Click
+    Private Sub btnBar_ProgrammaInfo_Click(sender As Object, e As EventArgs) Handles btnBar_ProgrammaInfo.Click
+        frmProgramInfo.ShowDialog()
+    End Sub
 
+    Private Sub btnBar_ProgramUpdate_Click(sender As Object, e As EventArgs) Handles btnBar_ProgramUpdate.Click
+        Web_update.Main()
+    End Sub
+
+    Private Sub btnBar_WebSite_Click(sender As Object, e As EventArgs) Handles btnBar_WebSite.Click
+        ' The same site as the link on frmProgramInfo.
+        Process.Start("http://www.symetia.example")
+    End Sub
+
+    Private Sub btnBar_OpenTalrarioBase_Click(sender As Object, e As EventArgs) Handles btnBar_OpenTalrarioBase.Click
+        Try
+            ' The workbook that frmMAIN_Load reads, opened with the program associated with .xlsx.
+            Process.Start(My.Application.Info.DirectoryPath & "\Lib\Symetia\TalrarioBase.xlsx")
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub btnBar_ResultToEscel_Click(sender As Object, e As EventArgs) Handles btnBar_ResultToEscel.Click
