@@ -177,10 +177,12 @@ Partial Public Class frmMAIN
         IsDirty = True
     End Sub
 
-    Private Sub txtBypass_MaxSnelheid_EditValueChanged(sender As Object, e As EventArgs) Handles txtBypass_MaxAirVelocity.EditValueChanged
+    Private Sub txtBypass_MaxSnelheid_EditValueChanged(sender As Object, e As EventArgs) Handles txtBypass_MaxAirVelocity.EditValueChanged, txtBypass_Height.EditValueChanged, txtBypass_Height.Leave, txtAvailableWidth.EditValueChanged, txtiWT_Airflow.Leave
         If blnIsLoading = True Then
             Exit Sub
         End If
+        ' Height, available width and winter supply airflow are joined here and in the width
+        ' handler below, so the width follows them unless the width box was entered last.
         ' While EnteringBypassWidth is set, a speed change does not recompute the thickness.
         If EnteringBypassWidth Then
             Exit Sub
@@ -216,7 +218,7 @@ Partial Public Class frmMAIN
         End If
     End Sub
 
-    Private Sub txtBypass_Width_EditValueChanged(sender As Object, e As EventArgs) Handles txtBypass_Width.EditValueChanged
+    Private Sub txtBypass_Width_EditValueChanged(sender As Object, e As EventArgs) Handles txtBypass_Width.EditValueChanged, txtBypass_Height.EditValueChanged, txtBypass_Height.Leave, txtAvailableWidth.EditValueChanged, txtiWT_Airflow.Leave
         If blnIsLoading = True Then
             Exit Sub
         End If
@@ -230,6 +232,75 @@ Partial Public Class frmMAIN
         Catch ex As Exception
         End Try
         IsDirty = True
+    End Sub
+
+    Private Sub txtiWT_Airflow_EditValueChanged(sender As Object, e As EventArgs) Handles txtiWT_Airflow.EditValueChanged, txtiWA_Airflow.EditValueChanged, txtiZT_Airflow.EditValueChanged, txtiZA_Airflow.EditValueChanged, txtiWT_AirMassflow.EditValueChanged, txtiWA_AirMassflow.EditValueChanged, txtiZT_AirMassflow.EditValueChanged, txtiZA_AirMassflow.EditValueChanged
+        If blnIsLoading = True Then
+            Exit Sub
+        End If
+        ' The conversion writes the twin box, whose change comes back here; updating stops that
+        ' echo so the edited box keeps the typed value.
+        If updating Then
+            Exit Sub
+        End If
+        updating = True
+        CalculeerAirflowsAndAirMassflows(sender)
+        updating = False
+        IsDirty = True
+    End Sub
+
+    Private Sub txtiWT_Temp_EditValueChanged(sender As Object, e As EventArgs) Handles txtiWT_Temp.EditValueChanged, txtiWT_RH.EditValueChanged, txtiWA_Temp.EditValueChanged, txtiWA_RH.EditValueChanged, txtiZT_Temp.EditValueChanged, txtiZT_RH.EditValueChanged, txtiZA_Temp.EditValueChanged, txtiZA_RH.EditValueChanged, cmbExchanger_Type.EditValueChanged
+        If blnIsLoading = True Then
+            Exit Sub
+        End If
+        IsDirty = True
+    End Sub
+
+    Private Sub txtBarometricPressure_EditValueChanged(sender As Object, e As EventArgs) Handles txtBarometricPressure.EditValueChanged
+        If blnIsLoading = True Then
+            Exit Sub
+        End If
+        ' The density box shows the density at 20 °C; partial input is ignored as in the bypass
+        ' handlers.
+        Try
+            txtAirDensity.Text = Math.Round(AirDensity(CInt(CDbl(txtBarometricPressure.Text)), 20), 2)
+        Catch ex As Exception
+        End Try
+        IsDirty = True
+    End Sub
+
+    Private Sub btnCopyAirflowToAll_Click(sender As Object, e As EventArgs) Handles btnCopyAirflowToAll.Click
+        ' Each copy raises its box's handler, so the mass flows follow.
+        txtiWA_Airflow.Text = txtiWT_Airflow.Text
+        txtiZT_Airflow.Text = txtiWT_Airflow.Text
+        txtiZA_Airflow.Text = txtiWT_Airflow.Text
+    End Sub
+
+    Private Sub btnCopyAirMassflowToAll_Click(sender As Object, e As EventArgs) Handles btnCopyAirMassflowToAll.Click
+        txtiWA_AirMassflow.Text = txtiWT_AirMassflow.Text
+        txtiZT_AirMassflow.Text = txtiWT_AirMassflow.Text
+        txtiZA_AirMassflow.Text = txtiWT_AirMassflow.Text
+    End Sub
+
+    Private Sub btnDefaultWaarden_Click(sender As Object, e As EventArgs) Handles btnDefaultWaarden.Click
+        txtiWT_Temp.Text = _ProgramSettings.iWT_Temp
+        txtiWT_RH.Text = _ProgramSettings.iWT_RH
+        txtiWA_Temp.Text = _ProgramSettings.iWA_Temp
+        txtiWA_RH.Text = _ProgramSettings.iWA_RH
+        txtiZT_Temp.Text = _ProgramSettings.iZT_Temp
+        txtiZT_RH.Text = _ProgramSettings.iZT_RH
+        txtiZA_Temp.Text = _ProgramSettings.iZA_Temp
+        txtiZA_RH.Text = _ProgramSettings.iZA_RH
+    End Sub
+
+    Private Sub btnShow_FlyPopUpWisselaars_Click(sender As Object, e As EventArgs) Handles btnShow_FlyPopUpWisselaars.Click
+        ' The list is recalculated first, so the flyout shows the sizes of the current width.
+        CalculeerAantalWisselaars()
+        FlyoutPanel1.ShowPopup()
+    End Sub
+
+    Private Sub btnClose_FlyPopUpWisselaars_Click(sender As Object, e As EventArgs) Handles btnClose_FlyPopUpWisselaars.Click, flypanAantalWisselaars.Click
+        FlyoutPanel1.HidePopup()
     End Sub
 
     Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As RowStyleEventArgs)
@@ -382,6 +453,30 @@ Partial Public Class frmMAIN
         panOutputdataWinter308.Location = New Point(25, 578)
         panOutputdataWinter308.Show()
         ' Runs after the panels are arranged and the season is set.
+        ResetSomeItems()
+        IsDirty = True
+    End Sub
+
+    Private Sub TileSummer_ItemClick(sender As Object, e As TileItemEventArgs) Handles TileSummer.ItemClick
+        CalculateForSeason = Season.Summer
+        panInputData1.Location = New Point(301, 44)
+        panInputData1.Show()
+        panInputData2.Location = New Point(301, 336)
+        panInputData2.Show()
+        panOutputData1.Hide()
+        ' With winter hidden, the summer panels take the winter column's positions.
+        panInputDataSummer.Location = New Point(447, 335)
+        panInputDataSummer.Show()
+        panInputDataWinter.Hide()
+
+        panOutputDataSummer.Location = New Point(162, 10)
+        panOutputDataSummer.Show()
+        panOutputDataWinter.Hide()
+        panOutputDataUnits.Location = New Point(296, 10)
+        panOutputDataUnits.Show()
+
+        panOutputdataWinter308.Location = New Point(25, 578)
+        panOutputdataWinter308.Show()
         ResetSomeItems()
         IsDirty = True
     End Sub

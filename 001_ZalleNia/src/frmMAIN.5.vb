@@ -407,7 +407,7 @@ Partial Public Class frmMAIN
 
     End Sub
 
-    Private Sub CalculeerAantalWisselaars()
+    Private Sub CalculeerAantalWisselaars() Handles txtExchanger_Width.EditValueChanged
 
         Dim INT_Map_Wisselaars As Integer
         Dim aub As Double
