@@ -176,7 +176,8 @@ Partial Public Class frmMAIN
             Exit Sub
         End If
         ' Height, available width and winter supply airflow are joined here and in the width
-        ' handler below, so the width follows them unless the width box was entered last.
+        ' handler below, which runs after this one: the width follows them unless the width box
+        ' was entered last.
         ' While EnteringBypassWidth is set, a speed change does not recompute the thickness.
         If EnteringBypassWidth Then
             Exit Sub
