@@ -232,7 +232,7 @@ Partial Public Class frmMAIN
         IsDirty = True
     End Sub
 
-    Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As RowStyleEventArgs)
+    Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As RowStyleEventArgs) Handles GridView2.RowStyle
         Dim View As GridView = CType(sender, GridView)
 
         ' Negative row handles are not data rows, so they are skipped.

@@ -80,6 +80,109 @@ Partial Public Class frmMAIN
 
     End Sub
 
+    Private Sub chkProposeType_TS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProposeType_TS.CheckedChanged
+
+        If chkProposeType_TS.Checked Then
+            Call ProposeIsSelected() '-  Uitzetten van -  Wisselaar Type - En -Bypass - En - Bypass Snelheid
+            _ProgramSettings.CalculationType = Data_ProgramSettings.WisselaarModel.TS '-   Wisselaar TYPE
+            chkProposeType_TSK.Checked = False
+            chkProposeType_TST.Checked = False
+            chkProposeType_GS.Checked = False
+            chkProposeType_GSK.Checked = False
+            chkProposeType_GSKomb.Checked = False
+        Else
+            If chkProposeType_TS.Checked = False And chkProposeType_TSK.Checked = False And chkProposeType_TST.Checked = False And chkProposeType_GS.Checked = False And chkProposeType_GSK.Checked = False And chkProposeType_GSKomb.Checked = False Then
+                Me.cmbExchanger_Type.Enabled = True
+                Me.chkBypass.Enabled = True
+                Me.txtBypass_MaxAirVelocity.Enabled = True
+            End If
+        End If
+
+    End Sub
+
+    Private Sub chkProposeType_TSK_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProposeType_TSK.CheckedChanged
+
+        If chkProposeType_TSK.Checked Then
+            Call ProposeIsSelected() '-  Uitzetten van -  Wisselaar Type - En -Bypass - En - Bypass Snelheid
+            _ProgramSettings.CalculationType = Data_ProgramSettings.WisselaarModel.TSK '-   Wisselaar TYPE
+            chkProposeType_TS.Checked = False
+            chkProposeType_TST.Checked = False
+            chkProposeType_GS.Checked = False
+            chkProposeType_GSK.Checked = False
+            chkProposeType_GSKomb.Checked = False
+        Else
+            If chkProposeType_TS.Checked = False And chkProposeType_TSK.Checked = False And chkProposeType_TST.Checked = False And chkProposeType_GS.Checked = False And chkProposeType_GSK.Checked = False And chkProposeType_GSKomb.Checked = False Then
+                Me.cmbExchanger_Type.Enabled = True
+                Me.chkBypass.Enabled = True
+                Me.txtBypass_MaxAirVelocity.Enabled = True
+            End If
+        End If
+
+    End Sub
+
+    Private Sub chkProposeType_TST_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProposeType_TST.CheckedChanged
+
+        If chkProposeType_TST.Checked Then
+            Call ProposeIsSelected() '-  Uitzetten van -  Wisselaar Type - En -Bypass - En - Bypass Snelheid
+            _ProgramSettings.CalculationType = Data_ProgramSettings.WisselaarModel.TST '-   Wisselaar TYPE
+            chkProposeType_TS.Checked = False
+            chkProposeType_TSK.Checked = False
+            chkProposeType_GS.Checked = False
+            chkProposeType_GSK.Checked = False
+            chkProposeType_GSKomb.Checked = False
+        Else
+            If chkProposeType_TS.Checked = False And chkProposeType_TSK.Checked = False And chkProposeType_TST.Checked = False And chkProposeType_GS.Checked = False And chkProposeType_GSK.Checked = False And chkProposeType_GSKomb.Checked = False Then
+                Me.cmbExchanger_Type.Enabled = True
+                Me.chkBypass.Enabled = True
+                Me.txtBypass_MaxAirVelocity.Enabled = True
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' CALCULATE. With a proposal box checked, a PROPOSAL run of that series without a size, whose
+    ''' CalculateWTW opens frmProposeSelection. Otherwise the type of cmbExchanger_Type ("Serie-Size")
+    ''' is calculated as after a chosen proposal: EN 308 (Winter and Summer only), normal, standard.
+    ''' </summary>
+    Private Sub TileCalculate_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileCalculate.ItemClick
+        If chkProposeType_TS.Checked Or chkProposeType_TSK.Checked Or chkProposeType_TST.Checked Or chkProposeType_GS.Checked Or chkProposeType_GSK.Checked Or chkProposeType_GSKomb.Checked Then
+            CalculeerStap(CalculationType.PROPOSAL, _ProgramSettings.CalculationType.ToString, "")
+            Exit Sub
+        End If
+        If cmbExchanger_Type.Text = String.Empty Then Exit Sub
+        Dim typeParts() As String = Split(cmbExchanger_Type.Text, "-")
+        CalculeerAantalWisselaars()
+        If CalculateForSeason <> Season.WinterSummer AndAlso Not CalculeerStap(CalculationType.EN308, typeParts(0), typeParts(1)) Then Exit Sub
+        If CalculeerStap(CalculationType.NORMAL, typeParts(0), typeParts(1)) Then CalculeerStap(CalculationType.STANDARD, typeParts(0), typeParts(1))
+    End Sub
+
+    ''' <summary>
+    ''' EUROVENT CLASSIFICATION: the EN 308 calculation of the chosen type, shown in the EN 308 boxes.
+    ''' </summary>
+    Private Sub tileShowEuroventPDF_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles tileShowEuroventPDF.ItemClick
+        If cmbExchanger_Type.Text = String.Empty Then Exit Sub
+        Dim typeParts() As String = Split(cmbExchanger_Type.Text, "-")
+        CalculeerStap(CalculationType.EN308, typeParts(0), typeParts(1))
+    End Sub
+
+    ''' <summary>
+    ''' One PrepareOpt and CalculateWTW with the configured delays. Returns False when PrepareOpt
+    ''' failed (e.g. the engine refused the licence), so its message stays in txtErr and no later
+    ''' step runs on an engine that did not start.
+    ''' </summary>
+    Private Function CalculeerStap(_CalculationType As CalculationType, ExchangerSerie As String, NominalExchangerSize As String) As Boolean
+        CalculateError = False
+        Application.DoEvents()
+        PrepareOpt(_CalculationType, ExchangerSerie, NominalExchangerSize)
+        Threading.Thread.Sleep(_ProgramSettings.CalculationDelay1)
+        Application.DoEvents()
+        If CalculateError Then Return False
+        CalculateWTW(_CalculationType)
+        Threading.Thread.Sleep(_ProgramSettings.CalculationDelay2)
+        Return True
+    End Function
+
     ''' <summary>
     ''' The two flags are kept mutually exclusive; whichever bypass box last had focus is marked as
     ''' the one being entered.
