@@ -94,7 +94,7 @@ Partial Public Class frmMAIN
                         ' results go through SetData into their own column, so the rows come from
                         ' the first result's parameter list.
                         If i = 1 Then
-                            Dim drNew As DataRow = dtData.Rows.Add(p(0))
+                            Dim drNew As DataRow = dtData.Rows.Add(p(0), p(1))
 
                             With drNew
 
