@@ -298,7 +298,7 @@ Partial Public Class frmMAIN
         FlyoutPanel1.HidePopup()
     End Sub
 
-    Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As RowStyleEventArgs)
+    Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As RowStyleEventArgs) Handles GridView2.RowStyle
         Dim View As GridView = CType(sender, GridView)
 
         ' Negative row handles are not data rows, so they are skipped.
