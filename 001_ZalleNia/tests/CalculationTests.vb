@@ -19,6 +19,8 @@ Public Class CalculationTests
         Dim oSettings As Data_ProgramSettings = GetPrivate(oForm, "_ProgramSettings")
         oSettings.CalculationDelay1 = 0
         oSettings.CalculationDelay2 = 0
+        ' As frmMAIN_Load sets it behind the expiry guard.
+        oForm.txtAirDensity.Text = 1.2
         For Each sSide As String In {"WT", "WA", "ZT", "ZA"}
             GetPrivate(oForm, "txti" & sSide & "_Airflow").Text = "3000"
             GetPrivate(oForm, "txti" & sSide & "_AirMassflow").Text = "3600"
