@@ -16,7 +16,7 @@ Public Class ProgramStartTests
                 Assert.Equal(CDbl(kvp.Value), CDbl(CallByName(oSettings, kvp.Key, CallType.Get)))
             Next
 
-            Assert.Equal(17, modCommon.ListWTWXTypes.Count)
+            Assert.Equal(20, modCommon.ListWTWXTypes.Count)
             Dim oType As Data_ExchangerTypes = modCommon.ListWTWXTypes.Find(Function(p) p.WTWX_Type = "TS-600")
             Assert.Equal(1200.0, oType.WTWX_Lengte)
             Assert.Equal(600.0, oType.WTWX_Hoogte)
