@@ -234,8 +234,12 @@ Partial Public Class frmMAIN
     End Sub
 
     Private Sub btnBar_WebSite_Click(sender As Object, e As EventArgs) Handles btnBar_WebSite.Click
-        ' The same site as the link on frmProgramInfo.
-        Process.Start("http://www.symetia.example")
+        Try
+            ' The same site as the link on frmProgramInfo.
+            Process.Start("http://www.symetia.example")
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub btnBar_OpenTalrarioBase_Click(sender As Object, e As EventArgs) Handles btnBar_OpenTalrarioBase.Click
