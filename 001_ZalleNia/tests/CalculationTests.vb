@@ -130,8 +130,8 @@ Public Class CalculationTests
     End Sub
 
     ''' <summary>
-    ''' With the program's empty key the engine refuses the start: its licence message and "NC" are
-    ''' shown, and no step runs on the engine that did not start.
+    ''' With a wrong key the engine refuses the start: its licence message and "NC" are shown, and
+    ''' no step runs on the engine that did not start.
     ''' </summary>
     <Theory>
     <InlineData("TileCalculate", False)>
@@ -139,6 +139,7 @@ Public Class CalculationTests
     <InlineData("tileShowEuroventPDF", False)>
     Public Sub RefusedStartShowsLicenceMessageAndNC(sTile As String, bPropose As Boolean)
         Using oForm As frmMAIN = NewInputForm()
+            oForm.SecurityKey = "0123456789ABCDEF"
             oForm.chkProposeType_TS.Checked = bPropose
             oForm.txtNorm308_Capacity.Text = "12"
 

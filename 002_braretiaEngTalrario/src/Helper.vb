@@ -108,7 +108,7 @@ Friend Class Helper
         If ipos <> 0 Then Mid(sSrc, ipos, 1) = " "
       Loop Until ipos = 0
 
-      iMove = Val("&H" & Left(sSrc, 2))
+      iMove = Val("&H" & sSrc.Substring(0, 2))
       For i = 3 To Len(sSrc) Step 2
         iSrc = Val("&H" & Trim(Mid(sSrc, i, 2)))
         If [iS] < iKeyLen Then

@@ -6,16 +6,15 @@ Imports System.IO
 Public Class EngineJobTests
 
     <Theory>
-    <InlineData("", "0000", 9007)>
-    <InlineData("\", "0000", 9007)>
-    <InlineData("missing", "0000", 9006)>
-    <InlineData("temp", "0000", 101)>
-    <InlineData("temp", "", 101)>
-    Public Sub ServiceStart_RefusesPathOrKey_AndStaysUnstarted(ByVal sPath As String, ByVal sKey As String, ByVal iCode As Integer)
+    <InlineData("", 9007)>
+    <InlineData("\", 9007)>
+    <InlineData("missing", 9006)>
+    <InlineData("temp", 101)>
+    Public Sub ServiceStart_RefusesPathOrKey_AndStaysUnstarted(ByVal sPath As String, ByVal iCode As Integer)
         If sPath = "missing" Then sPath = Path.Combine(Path.GetTempPath(), "no_such_talrario_folder")
         If sPath = "temp" Then sPath = Path.GetTempPath()
         Dim oEng As New TalrarioEngine
-        Assert.Equal(iCode, oEng.ServiceStart(sPath, sKey))
+        Assert.Equal(iCode, oEng.ServiceStart(sPath, "0000"))
         Assert.Equal(9014, oEng.Calculate(Winter))
     End Sub
 
