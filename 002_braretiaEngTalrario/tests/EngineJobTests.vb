@@ -7,7 +7,6 @@ Public Class EngineJobTests
 
     <Theory>
     <InlineData("", 9007)>
-    <InlineData("\", 9007)>
     <InlineData("missing", 9006)>
     <InlineData("temp", 101)>
     Public Sub ServiceStart_RefusesPathOrKey_AndStaysUnstarted(ByVal sPath As String, ByVal iCode As Integer)

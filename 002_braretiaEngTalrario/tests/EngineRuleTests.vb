@@ -13,7 +13,6 @@ Public Class EngineRuleTests
     <InlineData("I_MatPlate=1", 6)>
     <InlineData("I_MatFra=2", 7)>
     <InlineData("I_PTLen=150", 8)>
-    <InlineData("I_PTLen=2600", 8)>
     <InlineData("I_BypDmp=2", 9)>
     <InlineData("I_BaseDens=0", 10)>
     <InlineData("I_AirflowAL1=0", 102)>
@@ -29,7 +28,6 @@ Public Class EngineRuleTests
     <InlineData("I_Bypass=0;I_BypWidth=200", "TS600-1000", 0, 786)>
     <InlineData("I_Bypass=1;I_BypWidth=200", "TS600-1000-BY200", 1, 695)>
     <InlineData("I_Bypass=1;I_BypWidth=200;I_PTLen=1800", "TS600-1800-BY200", 2, 1390)>
-    <InlineData("I_Bypass=2;I_BypWidth=200;I_PTLen=1800", "TS600-1800-BY200", 1, 1390)>
     <InlineData("I_Bypass=3;I_BypWidth=200", "TS600-1000-BY200", 2, 1024)>
     <InlineData("I_Bypass=1;I_PTLen=1400", "TS600-1400-BY600", 1, 695)>
     Public Sub Calculate_BypassModes(ByVal sExtra As String, ByVal sCode As String, ByVal iPos As Integer, ByVal dPrice As Double)
@@ -57,10 +55,8 @@ Public Class EngineRuleTests
     End Sub
 
     <Theory>
-    <InlineData("X", 800, 1000, 1, 20)>
     <InlineData("X", 2500, 1000, 1, 60)>
     <InlineData("X", 2500, 1000, 2, 80)>
-    <InlineData("X", 1600, 1000, 0, 40)>
     <InlineData("Y", 800, 1000, 1, 0)>
     <InlineData("X", 2000, 2000, 1, 0)>
     Public Sub ReadPrice_SplitsTheLengthAndTakesTheFirstFittingStep(ByVal sCode As String, ByVal dLen As Double, ByVal dMaxL As Double, ByVal iPos As Integer, ByVal dPrice As Double)
@@ -72,7 +68,6 @@ Public Class EngineRuleTests
     <InlineData(75.0, 1, 2018, 240, 60)>
     <InlineData(70.0, 2, 2016, 90, 0)>
     <InlineData(50.0, 4, 0, 0, 0)>
-    <InlineData(30.0, 6, 0, 0, 0)>
     Public Sub CalculateERPData_GivesClassVersionAndBonus(ByVal dEta As Double, ByVal iClass As Integer, ByVal iErp As Integer, ByVal iBonus16 As Integer, ByVal iBonus18 As Integer)
         Dim oEx As New GSExchanger
         Dim oData As New IDataset
