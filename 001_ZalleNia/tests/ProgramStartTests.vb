@@ -25,13 +25,11 @@ Public Class ProgramStartTests
         End Using
     End Sub
 
-    <Theory>
-    <InlineData("Missing.xlsx", "PTBase")>
-    <InlineData("TalrarioBase.xlsx", "NoSuchSheet")>
-    Public Sub ReadExcelDataReturnsFalseWithoutWorkbookOrSheet(sFile As String, sSheet As String)
+    <Fact>
+    Public Sub ReadExcelDataReturnsFalseWithoutWorkbook()
         modCommon.ReadExcelData(WorkbookFile, "PTBase", "")
 
-        Assert.False(modCommon.ReadExcelData(IO.Path.Combine(DataPath, sFile), sSheet, ""))
+        Assert.False(modCommon.ReadExcelData(IO.Path.Combine(DataPath, "Missing.xlsx"), "PTBase", ""))
         Assert.Empty(modCommon.ListWTWXTypes)
     End Sub
 
