@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' Jobs 4 to 7: the input handlers of frmMAIN, reached by typing into its boxes (text changes
@@ -64,7 +63,7 @@ Public Class InputHandlerTests
     Public Sub BypassHeightAndWinterAirflowGiveTheBypassWidth()
         Using oForm As frmMAIN = NewMainForm()
             ' The question whether to take the opening height is answered with Cancel.
-            AnswerDialogs(Sub() oForm.chkBypass.Checked = True)
+            CloseDialogsWhile(Sub() oForm.chkBypass.Checked = True)
             oForm.txtAvailableWidth.Text = "2000"
             oForm.txtiWT_Airflow.Text = "3600"
             oForm.txtiZT_Airflow.Text = "3600"
@@ -107,29 +106,11 @@ Public Class InputHandlerTests
         Using oForm As frmMAIN = NewMainForm()
             oForm.txtAirDensity.Text = "x"
 
-            Dim oCaptions As List(Of String) = AnswerDialogs(Sub() oForm.txtiWT_Airflow.Text = "1000")
+            Dim lShown As List(Of String()) = CloseDialogsWhile(Sub() oForm.txtiWT_Airflow.Text = "1000")
 
-            Assert.Equal({"Message"}, oCaptions)
+            Assert.Equal("Message", Assert.Single(lShown)(0))
             Assert.Equal("", oForm.txtiWT_AirMassflow.Text)
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Runs the action and closes every modal dialog it opens; returns their captions.
-    ''' </summary>
-    Private Shared Function AnswerDialogs(ByVal oAction As Action) As List(Of String)
-        Dim oCaptions As New List(Of String)
-        Using oTimer As New Timer With {.Interval = 50}
-            AddHandler oTimer.Tick, Sub()
-                                        For Each oDialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
-                                            oCaptions.Add(oDialog.Text)
-                                            oDialog.Close()
-                                        Next
-                                    End Sub
-            oTimer.Start()
-            oAction()
-        End Using
-        Return oCaptions
-    End Function
 
 End Class

@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports System.Configuration
-Imports System.Windows.Forms
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraReports.UI
 
@@ -111,26 +110,6 @@ Public Class ReportTests
             oForm.txtBypass_Width.Text = "200"
         End If
         Return oForm
-    End Function
-
-    ''' <summary>
-    ''' Runs the action while a timer closes each modal window it opens; returns for each window its
-    ''' title followed by the lines of its text boxes.
-    ''' </summary>
-    Private Function CloseDialogsWhile(oAction As Action) As List(Of String())
-        Dim lShown As New List(Of String())
-        Using oTimer As New Timer With {.Interval = 50}
-            AddHandler oTimer.Tick,
-                Sub()
-                    For Each oDialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
-                        lShown.Add({oDialog.Text}.Concat(oDialog.Controls.OfType(Of TextBox).SelectMany(Function(t) t.Lines)).ToArray())
-                        oDialog.Close()
-                    Next
-                End Sub
-            oTimer.Start()
-            oAction()
-        End Using
-        Return lShown
     End Function
 
 End Class

@@ -3,6 +3,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
+Imports System.Windows.Forms
 Imports braretia.Eng.Talrario
 
 ' The forms and modCommon.ListWTWXTypes are shared state: the tests run one after another.
@@ -116,6 +117,26 @@ Public Module TestSupport
             t = t.BaseType
         End While
         Throw New MissingMemberException(oType.FullName, sName)
+    End Function
+
+    ''' <summary>
+    ''' Runs the action while a timer closes each modal window it opens; returns for each window its
+    ''' title followed by the lines of its text boxes.
+    ''' </summary>
+    Public Function CloseDialogsWhile(oAction As Action) As List(Of String())
+        Dim lShown As New List(Of String())
+        Using oTimer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler oTimer.Tick,
+                Sub()
+                    For Each oDialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                        lShown.Add({oDialog.Text}.Concat(oDialog.Controls.OfType(Of TextBox).SelectMany(Function(t) t.Lines)).ToArray())
+                        oDialog.Close()
+                    Next
+                End Sub
+            oTimer.Start()
+            oAction()
+        End Using
+        Return lShown
     End Function
 
 End Module
