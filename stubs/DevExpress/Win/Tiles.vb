@@ -1,6 +1,6 @@
 ' Stand-in for the tile control of DevExpress.XtraEditors (DevExpress WinForms): TileControl,
 ' TileGroup, TileItem and TileItemElement. Each tile is a flat Windows Forms button in a flow
-' panel; a click selects the tile and raises ItemClick on the tile and on the control.
+' panel; a click selects the tile and raises the tile's ItemClick.
 Imports System.Collections.ObjectModel
 Imports System.Collections.Specialized
 Imports DevExpress.Utils
@@ -14,12 +14,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class TileItemEventArgs
         Inherits EventArgs
-
-        Public Sub New(item As TileItem)
-            Me.Item = item
-        End Sub
-
-        Public ReadOnly Property Item As TileItem
     End Class
 
     Public Class TileItemAppearances
@@ -28,8 +22,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class TileControl
         Inherits FlowLayoutPanel
-
-        Public Event ItemClick(sender As Object, e As TileItemEventArgs)
 
         Private Const TileSide As Integer = 120
         Private Const TileGap As Integer = 4
@@ -145,7 +137,6 @@ Namespace DevExpress.XtraEditors
             Dim item As TileItem = CType(CType(sender, Button).Tag, TileItem)
             If AllowSelectedItem Then SelectedItem = item
             item.RaiseItemClick()
-            RaiseEvent ItemClick(Me, New TileItemEventArgs(item))
         End Sub
     End Class
 
@@ -222,7 +213,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Friend Sub RaiseItemClick()
-            RaiseEvent ItemClick(Me, New TileItemEventArgs(Me))
+            RaiseEvent ItemClick(Me, New TileItemEventArgs())
         End Sub
     End Class
 
