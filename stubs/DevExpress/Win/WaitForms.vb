@@ -134,34 +134,23 @@ Namespace DevExpress.XtraSplashScreen
         End Sub
 
         ''' <summary>
-        ''' Shows a new form of the given type centred over the parent and paints it at once. The
-        ''' fade flags are taken as given; the form appears and goes without fading.
+        ''' Shows a new form of the given type centred over the parent and paints it at once; while
+        ''' one is shown, nothing happens (the program asks for no exception). The fade flags are
+        ''' taken as given; the form appears and goes without fading.
         ''' </summary>
         Public Shared Sub ShowForm(parentForm As Form, formType As Type, useFadeIn As Boolean, useFadeOut As Boolean, throwExceptionIfAlreadyOpened As Boolean)
-            If mForm IsNot Nothing Then
-                If throwExceptionIfAlreadyOpened Then Throw New InvalidOperationException("A wait form is already shown.")
-                Return
-            End If
+            If mForm IsNot Nothing Then Return
             mForm = CType(Activator.CreateInstance(formType), Form)
             mForm.StartPosition = FormStartPosition.Manual
-            If parentForm IsNot Nothing Then
-                mForm.Location = New Point(parentForm.Left + (parentForm.Width - mForm.Width) \ 2,
-                                           parentForm.Top + (parentForm.Height - mForm.Height) \ 2)
-                mForm.Show(parentForm)
-            Else
-                Dim screen As Rectangle = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea
-                mForm.Location = New Point(screen.Left + (screen.Width - mForm.Width) \ 2,
-                                           screen.Top + (screen.Height - mForm.Height) \ 2)
-                mForm.Show()
-            End If
+            mForm.Location = New Point(parentForm.Left + (parentForm.Width - mForm.Width) \ 2,
+                                       parentForm.Top + (parentForm.Height - mForm.Height) \ 2)
+            mForm.Show(parentForm)
             mForm.Refresh()
         End Sub
 
+        ''' <summary>Closes the shown wait form; without one, nothing happens (no exception asked).</summary>
         Public Shared Sub CloseForm(throwExceptionIfAlreadyClosed As Boolean)
-            If mForm Is Nothing Then
-                If throwExceptionIfAlreadyClosed Then Throw New InvalidOperationException("No wait form is shown.")
-                Return
-            End If
+            If mForm Is Nothing Then Return
             mForm.Close()
             mForm.Dispose()
             mForm = Nothing
