@@ -14,37 +14,23 @@ Namespace DevExpress.Drawing
 
     Public Class DXFontAdditionalProperty
         Public Sub New(name As String, value As Object)
-            Me.Name = name : Me.Value = value
         End Sub
-        Public ReadOnly Property Name As String
-        Public ReadOnly Property Value As Object
     End Class
 
+    ''' <summary>The font of a report control; the text preview draws no fonts, so it is not kept.</summary>
     Public Class DXFont
         Public Sub New(name As String, size As Single)
-            Me.New(name, size, DXFontStyle.Regular)
         End Sub
         Public Sub New(name As String, size As Single, style As DXFontStyle)
-            Me.New(name, size, style, DXGraphicsUnit.Point, Nothing)
         End Sub
         Public Sub New(name As String, size As Single, style As DXFontStyle, unit As DXGraphicsUnit, additionalProperties As DXFontAdditionalProperty())
-            Me.Name = name : Me.Size = size : Me.Style = style : Me.Unit = unit
         End Sub
-        Public ReadOnly Property Name As String
-        Public ReadOnly Property Size As Single
-        Public ReadOnly Property Style As DXFontStyle
-        Public ReadOnly Property Unit As DXGraphicsUnit
     End Class
 
-    ''' <summary>Page margins in hundredths of an inch: left, right, top, bottom.</summary>
+    ''' <summary>Page margins (left, right, top, bottom); the text preview has no page, so they are not kept.</summary>
     Public Class DXMargins
         Public Sub New(left As Single, right As Single, top As Single, bottom As Single)
-            Me.Left = left : Me.Right = right : Me.Top = top : Me.Bottom = bottom
         End Sub
-        Public ReadOnly Property Left As Single
-        Public ReadOnly Property Right As Single
-        Public ReadOnly Property Top As Single
-        Public ReadOnly Property Bottom As Single
     End Class
 
 End Namespace

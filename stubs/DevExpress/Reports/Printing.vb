@@ -32,16 +32,10 @@ Namespace DevExpress.XtraPrinting
         StretchImage
     End Enum
 
-    ''' <summary>Inner spacing of a control, in units of Dpi per inch.</summary>
+    ''' <summary>Inner spacing of a control; the text preview has no layout, so it is not kept.</summary>
     Public Structure PaddingInfo
         Public Sub New(left As Integer, right As Integer, top As Integer, bottom As Integer, dpi As Single)
-            Me.Left = left : Me.Right = right : Me.Top = top : Me.Bottom = bottom : Me.Dpi = dpi
         End Sub
-        Public Property Left As Integer
-        Public Property Right As Integer
-        Public Property Top As Integer
-        Public Property Bottom As Integer
-        Public Property Dpi As Single
     End Structure
 
 End Namespace

@@ -20,10 +20,7 @@ Namespace DevExpress.XtraEditors.Controls
     ''' <summary>A button of a button editor; the combo box draws its own drop-down button.</summary>
     Public Class EditorButton
         Public Sub New(kind As ButtonPredefines)
-            Me.Kind = kind
         End Sub
-
-        Public ReadOnly Property Kind As ButtonPredefines
     End Class
 
 End Namespace
