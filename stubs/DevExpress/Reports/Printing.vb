@@ -12,12 +12,9 @@ Namespace DevExpress.XtraPrinting
         All = 1
     End Enum
 
-    ''' <summary>Holds the visibility the program sets for each preview command.</summary>
+    ''' <summary>The plain preview window has no commands, so the visibility set for them is not kept.</summary>
     Public Class PrintingSystemBase
-        Private ReadOnly _visibility As New Dictionary(Of PrintingSystemCommand, CommandVisibility)
-
         Public Sub SetCommandVisibility(command As PrintingSystemCommand, visibility As CommandVisibility)
-            _visibility(command) = visibility
         End Sub
     End Class
 
