@@ -12,12 +12,9 @@ Namespace DevExpress.XtraPrinting
         All = 1
     End Enum
 
-    ''' <summary>Holds the visibility the program sets for each preview command.</summary>
+    ''' <summary>The plain preview window has no commands, so the visibility set for them is not kept.</summary>
     Public Class PrintingSystemBase
-        Private ReadOnly _visibility As New Dictionary(Of PrintingSystemCommand, CommandVisibility)
-
         Public Sub SetCommandVisibility(command As PrintingSystemCommand, visibility As CommandVisibility)
-            _visibility(command) = visibility
         End Sub
     End Class
 
@@ -32,16 +29,10 @@ Namespace DevExpress.XtraPrinting
         StretchImage
     End Enum
 
-    ''' <summary>Inner spacing of a control, in units of Dpi per inch.</summary>
+    ''' <summary>Inner spacing of a control; the text preview has no layout, so it is not kept.</summary>
     Public Structure PaddingInfo
         Public Sub New(left As Integer, right As Integer, top As Integer, bottom As Integer, dpi As Single)
-            Me.Left = left : Me.Right = right : Me.Top = top : Me.Bottom = bottom : Me.Dpi = dpi
         End Sub
-        Public Property Left As Integer
-        Public Property Right As Integer
-        Public Property Top As Integer
-        Public Property Bottom As Integer
-        Public Property Dpi As Single
     End Structure
 
 End Namespace
