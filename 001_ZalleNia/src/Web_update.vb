@@ -22,29 +22,37 @@ Class Web_update
 
             MyWebRequest = DirectCast(WebRequest.Create(VersionFile.ToString), HttpWebRequest)
             MyWebResponse = DirectCast(MyWebRequest.GetResponse(), HttpWebResponse)
-            Dim MyStream As Stream = MyWebResponse.GetResponseStream()
-            Dim data(100000) As Byte
-            Dim bytesRead As Integer = data.Length
-            Dim offset As Integer = 0
-            While bytesRead > 0
-                Dim read As Integer = MyStream.Read(data, offset, bytesRead)
-                If read = 0 Then Exit While
-                offset += read
-                bytesRead -= read
-            End While
+            Dim MyStream As Stream = Nothing
+            myFileStream = Nothing
+            Try
+                MyStream = MyWebResponse.GetResponseStream()
+                Dim data(100000) As Byte
+                Dim bytesRead As Integer = data.Length
+                Dim offset As Integer = 0
+                While bytesRead > 0
+                    Dim read As Integer = MyStream.Read(data, offset, bytesRead)
+                    If read = 0 Then Exit While
+                    offset += read
+                    bytesRead -= read
+                End While
 
-            myFileStream = New FileStream("version.txt", FileMode.Create, FileAccess.Write)
-            myFileStream.Write(data, 0, offset)
-
-            MyStream.Close()
-            myFileStream.Close()
+                myFileStream = New FileStream("version.txt", FileMode.Create, FileAccess.Write)
+                myFileStream.Write(data, 0, offset)
+            Finally
+                If MyStream IsNot Nothing Then MyStream.Close()
+                If myFileStream IsNot Nothing Then myFileStream.Close()
+                MyWebResponse.Close()
+            End Try
 
             Dim file As New StreamReader("version.txt")
-            Dim newversion As Integer = file.ReadToEnd().Replace(".", "")
+            Dim newversion As Version = Nothing
+            Try
+                newversion = New Version(file.ReadToEnd().Trim())
+            Finally
+                file.Close()
+            End Try
 
-            file.Close()
-
-            If newversion > CInt(Application.ProductVersion.Replace(".", "")) Then
+            If newversion > New Version(Application.ProductVersion) Then
 
 
                 frmWebUpdate.ShowDialog()
