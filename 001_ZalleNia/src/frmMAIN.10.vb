@@ -259,7 +259,7 @@ Partial Public Class frmMAIN
             ' This opens the file with whatever program Windows has associated with .xlsx.
             Process.Start("Calculation.xlsx")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
