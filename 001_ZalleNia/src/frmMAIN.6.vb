@@ -413,6 +413,7 @@ Partial Public Class frmMAIN
                     frmProposal.ProgramSettings = _ProgramSettings
                     Dim res As DialogResult = frmProposal.ShowDialog(Me)
                     If res = DialogResult.OK Then
+                        oInterface.ServiceEnd()
                         ' If no type matches, Find returns Nothing and the next line throws into
                         ' the outer Catch.
                         CurSelWTWX = ListWTWXTypes.Find(
@@ -460,6 +461,7 @@ Partial Public Class frmMAIN
                         Application.DoEvents()
                         CalculateWTW(CalculationType.STANDARD)
                         Threading.Thread.Sleep(_ProgramSettings.CalculationDelay2)
+                        Exit Sub
                     Else
                         ' A cancelled proposal leaves the input marked as changed and hides the
                         ' results.
