@@ -39,6 +39,7 @@ Public Class frmWebUpdate
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             Application.Exit()
         Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             MessageBox.Show("Download error, please try again later.")
         End Try
 
