@@ -146,10 +146,10 @@ Partial Public Class rptDataSheet_C_Summer
 
         Dim myAppVersion = System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
-        ' The assembly version is shown here. The next label uses Application.ProductVersion,
+        ' The assembly version is shown here. The next label uses the executable's file version,
         ' which can differ from it.
         XrLblSoftwareVersion.Text = "Program version " & [Assembly].GetExecutingAssembly().GetName().Version.ToString
-        XrLblFileVersion.Text = "File version " & Application.ProductVersion
+        XrLblFileVersion.Text = "File version " & myAppVersion.FileVersion
         XrLblProgramName.Text = "Program name " & Application.ProductName
 
     End Sub
