@@ -148,10 +148,10 @@ Partial Public Class rptDataSheet_C_Summer_BP
         XrLblDateTimeStamp.Text = "Datasheet generated on " & Format(Now, "dd-MM-yyyy - HH:mm")
 
         Dim version As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
-        ' Shows the assembly version. The next line shows Application.ProductVersion, which is
-        ' taken from separate version attributes and need not match this one.
+        ' Shows the assembly version. The next line shows the executable's file version, which is
+        ' taken from a separate version attribute and need not match this one.
         XrLblSoftwareVersion.Text = "Program version " & Assembly.GetExecutingAssembly().GetName().Version.ToString()
-        XrLblFileVersion.Text = "File version " & Application.ProductVersion
+        XrLblFileVersion.Text = "File version " & version.FileVersion
 
         XrLblProgramName.Text = "Program name " & Application.ProductName
 
