@@ -129,10 +129,10 @@ Partial Public Class rptDataSheet_C_Winter
         XrLblDateTimeStamp.Text = "Datasheet generated on " & Format(Now, "dd-MM-yyyy - HH:mm")
 
         Dim myFileVersionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
-        ' The assembly version and Application.ProductVersion are read from different sources, so
+        ' The assembly version and the executable's file version are read from different sources, so
         ' the two version labels can differ.
         XrLblSoftwareVersion.Text = "Program version " & Assembly.GetExecutingAssembly.GetName().Version.ToString
-        XrLblFileVersion.Text = "File version " & Application.ProductVersion
+        XrLblFileVersion.Text = "File version " & myFileVersionInfo.FileVersion
         XrLblProgramName.Text = "Program name " & Application.ProductName
     End Sub
 
