@@ -183,9 +183,9 @@ Partial Public Class rptDataSheet_C_Winter_BP
         Dim myVersionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
         ' This is the version of the assembly containing this report. The next line takes the
-        ' product version from the application, and the two can differ.
+        ' file version of the executable, and the two can differ.
         XrLblSoftwareVersion.Text = "Program version " & Assembly.GetExecutingAssembly.GetName.Version.ToString
-        XrLblFileVersion.Text = "File version " & Application.ProductVersion
+        XrLblFileVersion.Text = "File version " & myVersionInfo.FileVersion
         XrLblProgramName.Text = "Program name " & Application.ProductName
 
 
