@@ -73,6 +73,7 @@ Partial Public Class rptDataSheet_Summer
         ' match. The match is case-sensitive under the default Option Compare Binary, and "TST"
         ' anywhere in the type selects the TST picture and setting. Other types, including plain
         ' TS, fall to the Else branch.
+        If XrPictureBox4.Image IsNot Nothing Then XrPictureBox4.Image.Dispose()
         If InStr(exchanger.Exchanger_Type, "TST") Then
             ' The relative file name resolves against the current working directory, not the
             ' executable folder. A missing file throws FileNotFoundException, and the file stays
@@ -174,11 +175,10 @@ Partial Public Class rptDataSheet_Summer
         XrLblDateTimeStamp.Text = "Datasheet generated on " & Format(Now, "dd-MM-yyyy - HH:mm")
 
         Dim versionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
-        ' Shows the assembly version, while the next line shows Application.ProductVersion. That
-        ' value comes from the informational version, or the file version when none is set, so the
-        ' two lines can differ.
+        ' Shows the assembly version, while the next line shows the file version read above, so
+        ' the two lines can differ.
         XrLblSoftwareVersion.Text = "Program version " & System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString()
-        XrLblFileVersion.Text = "File version " & Application.ProductVersion
+        XrLblFileVersion.Text = "File version " & versionInfo.FileVersion
         XrLblProgramName.Text = "Program name " & Application.ProductName
 
     End Sub
