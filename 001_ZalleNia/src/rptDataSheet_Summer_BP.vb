@@ -77,6 +77,7 @@ Partial Public Class rptDataSheet_Summer_BP
                                     exchanger.Bypass_Width.ToString
 
         'Norm308 Label
+        Dim oldImage As Image = XrPictureBox4.Image
         If InStr(exchanger.Exchanger_Type, "TST") Then
             ' The relative path is resolved against the current working directory, not the program
             ' folder. Image.FromFile throws if the file is absent and keeps the file locked while
@@ -89,6 +90,7 @@ Partial Public Class rptDataSheet_Summer_BP
             XrPictureBox4.Image = Image.FromFile("TS_BP.PNG")
             XrTableCell_PressDiffOnDP.Text = "Influence of pressure difference on DP = " & My.Settings.InfluenceOfPressureDifferenceOnDP_TS.ToString & " Pa"
         End If
+        If oldImage IsNot Nothing AndAlso oldImage IsNot XrPictureBox4.Image Then oldImage.Dispose()
 
         ' Non-string values are converted to text with the current culture, so decimal separators
         ' follow the machine settings.
@@ -177,7 +179,7 @@ Partial Public Class rptDataSheet_Summer_BP
         ' the entry executable. The versions can differ when the report lives in a separate
         ' library.
         XrLblSoftwareVersion.Text = "Program version " & System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString
-        XrLblFileVersion.Text = "File version " & Application.ProductVersion
+        XrLblFileVersion.Text = "File version " & myCurrentAssembly.FileVersion
         XrLblProgramName.Text = "Program name " & Application.ProductName
 
     End Sub
