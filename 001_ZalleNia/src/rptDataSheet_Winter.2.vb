@@ -78,6 +78,7 @@ Partial Public Class rptDataSheet_Winter
         ' InStr returns the 1-based position of the match, or 0 when there is none. Any type
         ' containing "TST" anywhere takes this branch, since InStr("XTST", "TST") = 2 counts as
         ' True. Plain "TS" types never contain it and fall to Else.
+        Dim previousImage As Image = XrPictureBox4.Image
         If InStr(exchanger.Exchanger_Type, "TST") Then
             ' The relative file name resolves against the current working directory, not the
             ' program folder. A missing file throws, and the sheet is not printed.
@@ -89,6 +90,7 @@ Partial Public Class rptDataSheet_Winter
             XrPictureBox4.Image = Image.FromFile("TS.PNG") 'Set Picture box4 image
             XrTableCell_PressDiffOnDP.Text = "Influence of pressure difference on DP = " & My.Settings.InfluenceOfPressureDifferenceOnDP_TS.ToString & " Pa"
         End If
+        If previousImage IsNot Nothing Then previousImage.Dispose()
 
         ' Numeric values become text using the current culture, so decimal separators follow the
         ' machine settings.
@@ -198,7 +200,7 @@ Partial Public Class rptDataSheet_Winter
         XrLblSoftwareVersion.Text = "Program version " & System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString
 
         'update file version 
-        XrLblFileVersion.Text = "File version " & Application.ProductVersion
+        XrLblFileVersion.Text = "File version " & fvi.FileVersion
 
         'update program name
         XrLblProgramName.Text = "Program name " & Application.ProductName
