@@ -61,6 +61,8 @@ Partial Public Class rptDataSheet_Winter_BP
         ' readable text form.
         XrLblExchanger_Type.Text = exchanger.Exchanger_Type & " - " & exchanger.Exchanger_Width.ToString & " - Bypass " & exchanger.Bypass_Width.ToString
 
+        If XrPictureBox4.Image IsNot Nothing Then XrPictureBox4.Image.Dispose()
+
         ' InStr returns the 1-based position or 0, so any type containing "TST" anywhere takes
         ' this branch; every other type, and Nothing, falls through to the TS picture and setting.
         If InStr(exchanger.Exchanger_Type, "TST") Then
@@ -155,12 +157,12 @@ Partial Public Class rptDataSheet_Winter_BP
         Dim myVMAJOR As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
         ' GetExecutingAssembly is the assembly holding this report, which need not be the
-        ' executable, so this can differ from the product version printed below.
+        ' executable, so this can differ from the file version printed below.
         XrLblSoftwareVersion.Text = "Program version " + Assembly.GetExecutingAssembly().GetName().Version.ToString
 
-        ' ProductVersion is read from the executable's version resource, not from the assembly
+        ' FileVersion is read from the executable's version resource, not from the assembly
         ' identity used above.
-        XrLblFileVersion.Text = "File version " + Application.ProductVersion
+        XrLblFileVersion.Text = "File version " + myVMAJOR.FileVersion
 
         XrLblProgramName.Text = "Program name " + Application.ProductName
 
