@@ -118,8 +118,8 @@ Friend Class DataPut
         oFields.Value("O_PTLam") = oData.OPTLam
         oFields.Value("O_PTLamMM") = oData.OPTLamMM
         oFields.Value("O_PTDimA") = oData.OPTDimA
-        oFields.Value("O_PTDimB") = oData.OPTDimC
-        oFields.Value("O_PTDimC") = oData.OPTDimB
+        oFields.Value("O_PTDimB") = oData.OPTDimB
+        oFields.Value("O_PTDimC") = oData.OPTDimC
         oFields.Value("O_PTDimD") = oData.OPTDiag
         oFields.Value("O_PTDimE") = oData.OPTDimE
 

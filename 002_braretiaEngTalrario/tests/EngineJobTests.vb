@@ -33,6 +33,7 @@ Public Class EngineJobTests
         Dim r As Dictionary(Of String, String) = Assert.Single(oRes)
         Assert.Equal("TS600-1000", r("O_Code"))
         Assert.Equal(786.0, Num(r, "O_Price"))                  ' Prices sheet: TS600 at step 1000
+        Assert.Equal({600.0, 300.0}, {Num(r, "O_PTDimB"), Num(r, "O_PTDimC")})  ' PTBase: DimB, DimC of TS-600
         Assert.InRange(Num(r, "O_EtatZL1"), 50.0, 90.0)
         Assert.True(Num(r, "O_EtafZL1") > Num(r, "O_EtatZL1"))  ' the exhaust condenses
         Assert.True(Num(r, "O_Waterm1") > 0)
