@@ -191,7 +191,7 @@ Friend Class GSExchanger
                             If mData.IBypVelo <> 0 Then
                                 ' The width for a requested bypass velocity is rounded up to a
                                 ' multiple of the step, then only that single width is tried.
-                                dBypMinSize = Math.Ceiling((dVelowap / 3600) / mData.IBypVelo / p.DimF / dBypStepSize) * dBypStepSize
+                                dBypMinSize = Math.Ceiling((dVelowap / 3600) / mData.IBypVelo / (p.DimF / 1000) * 1000 / dBypStepSize) * dBypStepSize
                                 dBypMaxSize = dBypMinSize
                                 dBypStepSize = 1
 
@@ -207,7 +207,7 @@ Friend Class GSExchanger
                                 ' For example, 3600 m3/h, BYPMAXOPTVELO 2 and DimF 500 give 0.5 /
                                 ' 0.5 * 1000 = 1000, which is already a multiple of a step of 50.
                                 dBypMinSize = Math.Ceiling((dVelowap / 3600) / CDbl(mPAR("BYPMAXOPTVELO")) / (p.DimF / 1000) * 1000 / dBypStepSize) * dBypStepSize
-                                dBypMaxSize = dBypMinSize
+                                dBypMaxSize = Math.Ceiling((dLen / 2) / dBypStepSize) * dBypStepSize
 
                                 If dBypMinSize > dLen / 2 Then
                                     bCalc = False
@@ -276,9 +276,10 @@ Friend Class GSExchanger
                                     'efficiency verification
                                     If bCalc AndAlso mData.OEtafZL1 < mData.IEtaZL1 And mData.IEtaZL1 <> 0.0 Then bCalc = False
 
-                                    ' Leaves the bypass loop for this block type. bCalc keeps its
-                                    ' current value, and that value decides the storing below.
+                                    ' Leaves the bypass loop for this block type and rejects the
+                                    ' result, so nothing is stored below.
                                     If bCalc AndAlso (mData.OVeloAL1 < dVeloStart Or mData.OVeloZL1 < dVeloStart) And dVeloStart <> 0.0 Then
+                                        bCalc = False
                                         'exit because we can not find any solution with this configuration
                                         'going to the next size
                                         Exit For
@@ -298,6 +299,7 @@ Friend Class GSExchanger
                                     If bCalc AndAlso mData.OEtafZL2 < mData.IEtaZL2 And mData.IEtaZL2 <> 0.0 Then bCalc = False
 
                                     If bCalc AndAlso (mData.OVeloAL2 < dVeloStart Or mData.OVeloZL2 < dVeloStart) And dVeloStart <> 0.0 Then
+                                        bCalc = False
                                         'exit because we can not find any solution with this configuration
                                         'going to the next size
                                         Exit For
@@ -396,7 +398,7 @@ Friend Class GSExchanger
                         ' chosen.
                         oWork.Work(p, mPAR, dLen, dAfTleZL1, 5.0, 50.0, dAfTleZL1, 25.0, 15.0, _
                                 0, 0, 0, 0, 0, 0, _
-                                CounterFlowWorker.CalcMode.Winter, 101325, iQta, mData.OBypWidth, mData)
+                                CounterFlowWorker.CalcMode.Winter, 101325, iQta, oNewData.OBypWidth, mData)
 
                         'calculation of the TFA
                         Dim dDpat, dDpat2, dEtat, dAffRea, dAffNom As Double

@@ -30,6 +30,7 @@ Public Class EngineRuleTests
     <InlineData("I_Bypass=1;I_BypWidth=200;I_PTLen=1800", "TS600-1800-BY200", 2, 1390)>
     <InlineData("I_Bypass=3;I_BypWidth=200", "TS600-1000-BY200", 2, 1024)>
     <InlineData("I_Bypass=1;I_PTLen=1400", "TS600-1400-BY600", 1, 695)>
+    <InlineData("I_Bypass=1;I_BypVelo=5;I_PTLen=1400", "TS600-1400-BY600", 1, 695)>
     Public Sub Calculate_BypassModes(ByVal sExtra As String, ByVal sCode As String, ByVal iPos As Integer, ByVal dPrice As Double)
         Dim oRes As List(Of Dictionary(Of String, String)) = Nothing
         Assert.Equal(0, Calc(sExtra, oRes))
@@ -47,11 +48,13 @@ Public Class EngineRuleTests
         Dim oLens As New List(Of Double)
         For Each r As Dictionary(Of String, String) In oRes
             oLens.Add(Num(r, "O_PTLen"))
-            Assert.InRange(Num(r, "O_VeloAL1"), 0.0, 4.0)       ' OPTSTEPMAXVELO
+            Assert.InRange(Num(r, "O_VeloAL1"), 1.0, 4.0)       ' OPTSTEPMINVELO to OPTSTEPMAXVELO
+            Assert.InRange(Num(r, "O_VeloZL1"), 1.0, 4.0)
             Assert.InRange(Num(r, "O_DpafAL1"), 0.0, 250.0)
         Next
-        ' 200 to 700 mm are too small (velocity or pressure drop); then OPTSTEPLEN steps to MAXBLOCKLEN.
-        Assert.Equal(Linq.Enumerable.Range(8, 18).Select(Function(i) i * 100.0), oLens)
+        ' 200 to 700 mm are too small (velocity or pressure drop); then OPTSTEPLEN steps until the
+        ' velocity falls below OPTSTEPMINVELO at MAXBLOCKLEN.
+        Assert.Equal(Linq.Enumerable.Range(8, 17).Select(Function(i) i * 100.0), oLens)
     End Sub
 
     <Theory>
