@@ -151,7 +151,6 @@ Friend Class Helper
     ' Standart-Bedingungen (T=20°C, atm H=0)
     dTd = 20.0
     dBar0 = 1013
-    dRf = 0
 
     ' Basis-Zust.1.d. AT (Annahme=0°C, rel. RF=0)
     dH0 = 0
