@@ -42,9 +42,9 @@ Friend Class SFields
 
             Dim sSplit() As String = Split(sData, vbLf)
             If sSplit(1).Length = 0 Then
-                Return False
+                Return True
             End If
-            Return True
+            Return False
         End Get
     End Property
     '------------------------------------------------------------------------ GetValue
