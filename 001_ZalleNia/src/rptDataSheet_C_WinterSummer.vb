@@ -151,7 +151,7 @@ Partial Public Class rptDataSheet_C_WinterSummer
         XrLblDateTimeStamp.Text = "Datasheet generated on " & Format(Now, "dd-MM-yyyy - HH:mm")
 
         XrLblSoftwareVersion.Text = "Program version " & System.Reflection.Assembly.GetExecutingAssembly.GetName().Version.ToString
-        XrLblFileVersion.Text = "File version " & Application.ProductVersion
+        XrLblFileVersion.Text = "File version " & System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.ExecutablePath).FileVersion
         XrLblProgramName.Text = "Program name " & Application.ProductName
 
     End Sub

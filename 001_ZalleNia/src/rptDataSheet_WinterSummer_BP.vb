@@ -18,6 +18,7 @@ Partial Public Class rptDataSheet_WinterSummer_BP
     Private Sub rptDataSheet_BeforePrint(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
         XrLblExchanger_Type.Text = exchanger.Exchanger_Type & " - " & exchanger.Exchanger_Width.ToString & " - Bypass " & exchanger.Bypass_Width.ToString
 
+        If XrPictureBox4.Image IsNot Nothing Then XrPictureBox4.Image.Dispose()
         If InStr(exchanger.Exchanger_Type, "TST") Then
             XrPictureBox4.Image = Image.FromFile("TST_BP.PNG")
             XrTableCell_PressDiffOnDP.Text = "Influence of pressure difference on DP = " + (My.Settings.InfluenceOfPressureDifferenceOnDP_TST).ToString + " Pa"
@@ -137,7 +138,7 @@ Partial Public Class rptDataSheet_WinterSummer_BP
 
         XrLblSoftwareVersion.Text = "Program version " + System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString
 
-        XrLblFileVersion.Text = "File version " + Application.ProductVersion
+        XrLblFileVersion.Text = "File version " + System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.ExecutablePath).FileVersion
 
         XrLblProgramName.Text = "Program name " + Application.ProductName
 
