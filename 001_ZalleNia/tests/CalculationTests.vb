@@ -3,7 +3,7 @@ Imports System.Linq
 Imports braretia.Eng.Talrario
 
 ''' <summary>
-''' Jobs 8, 9 and 10: the type proposal, CALCULATE and the EN 308 classification. The engine
+''' The type proposal, CALCULATE and the EN 308 classification. The engine
 ''' refuses every start without a key, so the calculations begin behind its licence check: an
 ''' engine started by TestSupport sits in oInterface and the input table is built as PrepareOpt
 ''' builds it after its licence step.

@@ -1,7 +1,7 @@
 Imports System.Drawing
 
 ''' <summary>
-''' Jobs 4 to 7: the input handlers of frmMAIN, reached by typing into its boxes (text changes
+''' The input handlers of frmMAIN, reached by typing into its boxes (text changes
 ''' raise EditValueChanged), by OnLeave/OnClick and by the summer tile, on a form built as the
 ''' program's start builds it.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 3: the program's start builds frmMAIN and reads the exchanger types from the shipped
+''' The program's start builds frmMAIN and reads the exchanger types from the shipped
 ''' workbook (the Load that calls ReadExcelData stays behind its expiry guard).
 ''' </summary>
 Public Class ProgramStartTests

@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraReports.UI
 
 ''' <summary>
-''' Job 11: CREATE REPORT (tileShowOutput) previews the datasheet chosen by exchanger type, season
+''' CREATE REPORT (tileShowOutput) previews the datasheet chosen by exchanger type, season
 ''' and bypass, filled from the result boxes. The modal windows it opens (the preview, message
 ''' boxes) are read and closed from the test by a timer.
 ''' </summary>

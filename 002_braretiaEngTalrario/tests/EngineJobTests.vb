@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Job 1 (engine start and end) and job 2 (a calculation read back as the front end does).
+''' Engine start and end, and a calculation read back as the front end does.
 ''' </summary>
 Public Class EngineJobTests
 
