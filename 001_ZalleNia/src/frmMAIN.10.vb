@@ -251,7 +251,7 @@ Partial Public Class frmMAIN
         End Try
     End Sub
 
-    Private Sub btnBar_ResultToEscel_Click(sender As Object, e As EventArgs) Handles btnBar_ResultToEscel.Click
+    Private Sub btnBar_ResultToExcel_Click(sender As Object, e As EventArgs) Handles btnBar_ResultToExcel.Click
         Try
             ' The relative path puts the file in the current working directory and overwrites any
             ' earlier Calculation.xlsx there.

@@ -59,7 +59,7 @@ Partial Class frmMAIN
         Me.panBarButtons.Appearance.BackColor = System.Drawing.Color.DimGray
         Me.panBarButtons.Appearance.Options.UseBackColor = True
         Me.panBarButtons.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.panBarButtons.Controls.Add(Me.btnBar_ResultToEscel)
+        Me.panBarButtons.Controls.Add(Me.btnBar_ResultToExcel)
         Me.panBarButtons.Controls.Add(Me.btnBar_OpenTalrarioBase)
         Me.panBarButtons.Controls.Add(Me.lblApplicationCulture)
         Me.panBarButtons.Controls.Add(Me.btnBar_WebSite)
@@ -73,23 +73,23 @@ Partial Class frmMAIN
         Me.panBarButtons.Size = New System.Drawing.Size(762, 29)
         Me.panBarButtons.TabIndex = 668
         '
-        'btnBar_ResultToEscel
+        'btnBar_ResultToExcel
         '
-        Me.btnBar_ResultToEscel.Appearance.BackColor = System.Drawing.Color.DarkSeaGreen
-        Me.btnBar_ResultToEscel.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
-        Me.btnBar_ResultToEscel.Appearance.ForeColor = System.Drawing.Color.White
-        Me.btnBar_ResultToEscel.Appearance.Options.UseBackColor = True
-        Me.btnBar_ResultToEscel.Appearance.Options.UseFont = True
-        Me.btnBar_ResultToEscel.Appearance.Options.UseForeColor = True
-        Me.btnBar_ResultToEscel.Location = New System.Drawing.Point(508, 0)
-        Me.btnBar_ResultToEscel.LookAndFeel.SkinName = "Visual Studio 2013 Dark"
-        Me.btnBar_ResultToEscel.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
-        Me.btnBar_ResultToEscel.LookAndFeel.UseDefaultLookAndFeel = False
-        Me.btnBar_ResultToEscel.Name = "btnBar_ResultToEscel"
-        Me.btnBar_ResultToEscel.Size = New System.Drawing.Size(120, 27)
-        Me.btnBar_ResultToEscel.TabIndex = 27
-        Me.btnBar_ResultToEscel.Text = "Result To Excel"
-        Me.btnBar_ResultToEscel.ToolTip = "Program information"
+        Me.btnBar_ResultToExcel.Appearance.BackColor = System.Drawing.Color.DarkSeaGreen
+        Me.btnBar_ResultToExcel.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
+        Me.btnBar_ResultToExcel.Appearance.ForeColor = System.Drawing.Color.White
+        Me.btnBar_ResultToExcel.Appearance.Options.UseBackColor = True
+        Me.btnBar_ResultToExcel.Appearance.Options.UseFont = True
+        Me.btnBar_ResultToExcel.Appearance.Options.UseForeColor = True
+        Me.btnBar_ResultToExcel.Location = New System.Drawing.Point(508, 0)
+        Me.btnBar_ResultToExcel.LookAndFeel.SkinName = "Visual Studio 2013 Dark"
+        Me.btnBar_ResultToExcel.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
+        Me.btnBar_ResultToExcel.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.btnBar_ResultToExcel.Name = "btnBar_ResultToExcel"
+        Me.btnBar_ResultToExcel.Size = New System.Drawing.Size(120, 27)
+        Me.btnBar_ResultToExcel.TabIndex = 27
+        Me.btnBar_ResultToExcel.Text = "Result To Excel"
+        Me.btnBar_ResultToExcel.ToolTip = "Program information"
         '
         'btnBar_OpenTalrarioBase
         '

@@ -56,7 +56,7 @@ Partial Public Class frmMAIN
             If dlgLogOn.DialogResult = DialogResult.OK Then
                 If dlgLogOn.EnteredPassword = DString(My.Settings.PwdU) Then
                     btnBar_OpenTalrarioBase.Visible = True
-                    btnBar_ResultToEscel.Visible = True
+                    btnBar_ResultToExcel.Visible = True
                 End If
             End If
         End If
@@ -97,7 +97,7 @@ Partial Public Class frmMAIN
         txtBypass_MaxAirVelocity.Enabled = False
 
         btnBar_OpenTalrarioBase.Visible = False
-        btnBar_ResultToEscel.Visible = False
+        btnBar_ResultToExcel.Visible = False
 
         ' A failed read only shows a message; loading continues.
         If Not ReadExcelData(My.Application.Info.DirectoryPath & "\Lib\Symetia\TalrarioBase.xlsx", "PTBase", DString(My.Settings.PwdE)) Then

@@ -269,7 +269,7 @@ Partial Class frmMAIN
         grdOutput = New DevExpress.XtraGrid.GridControl()
         GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
         panBarButtons = New DevExpress.XtraEditors.PanelControl()
-        btnBar_ResultToEscel = New DevExpress.XtraEditors.SimpleButton()
+        btnBar_ResultToExcel = New DevExpress.XtraEditors.SimpleButton()
         btnBar_OpenTalrarioBase = New DevExpress.XtraEditors.SimpleButton()
         lblApplicationCulture = New DevExpress.XtraEditors.LabelControl()
         btnBar_WebSite = New DevExpress.XtraEditors.SimpleButton()

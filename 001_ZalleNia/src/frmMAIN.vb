@@ -21,7 +21,7 @@ Partial Public Class frmMAIN
     Friend WithEvents chkProposeType_GSK As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents chkProposeType_GS As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents chkProposeType_GSKomb As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents btnBar_ResultToEscel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBar_ResultToExcel As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnBar_OpenTalrarioBase As DevExpress.XtraEditors.SimpleButton
 
 
