@@ -9,7 +9,7 @@ Friend Class DataPut
     ''' whatever values its dataset members hold. Energy-label fields are not written here;
     ''' FillErpData handles them.
     ''' </summary>
-    Public Shared Sub GSExchenagerData(ByVal oData As IDataset, ByVal oFields As SFields)
+    Public Shared Sub GSExchangerData(ByVal oData As IDataset, ByVal oFields As SFields)
         ' Family and product are copied from input field to output field and never pass through
         ' the dataset. They reach the output unchanged by the calculation.
         oFields.Value("O_Family") = oFields.Value("I_Family")
@@ -149,7 +149,7 @@ Friend Class DataPut
 
     ''' <summary>
     ''' Writes only the energy-label results. Callers must invoke it separately if these fields are
-    ''' needed, because GSExchenagerData leaves them untouched.
+    ''' needed, because GSExchangerData leaves them untouched.
     ''' </summary>
     Public Shared Sub FillErpData(ByVal oData As IDataset, ByVal oFields As SFields)
         oFields.Value("O_EnEff") = oData.OEnEff

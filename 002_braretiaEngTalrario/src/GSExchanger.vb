@@ -370,7 +370,7 @@ Friend Class GSExchanger
                         Dim oLoad As SFields = mInp.CloneMe()
 
                         'put work data into the Database
-                        DataPut.GSExchenagerData(mData, oLoad)
+                        DataPut.GSExchangerData(mData, oLoad)
 
                         'Creating new dataset to avoid cross pollution of OUT
                         Dim oNewData As IDataset
