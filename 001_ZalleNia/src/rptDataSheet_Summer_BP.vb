@@ -174,12 +174,12 @@ Partial Public Class rptDataSheet_Summer_BP
         ' Uses the local clock, with day first and 24-hour time.
         XrLblDateTimeStamp.Text = "Datasheet generated on " & Format(Now, "dd-MM-yyyy - HH:mm")
 
-        Dim myCurrentAssembly As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
+        Dim myVersionInfo As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
         ' GetExecutingAssembly is the assembly holding this report, while the next two lines read
         ' the entry executable. The versions can differ when the report lives in a separate
         ' library.
         XrLblSoftwareVersion.Text = "Program version " & System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString
-        XrLblFileVersion.Text = "File version " & myCurrentAssembly.FileVersion
+        XrLblFileVersion.Text = "File version " & myVersionInfo.FileVersion
         XrLblProgramName.Text = "Program name " & Application.ProductName
 
     End Sub

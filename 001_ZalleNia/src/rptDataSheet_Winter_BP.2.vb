@@ -154,7 +154,7 @@ Partial Public Class rptDataSheet_Winter_BP
         ' MM is the month and mm the minutes; HH gives a 24-hour clock, taken from local time.
         XrLblDateTimeStamp.Text = "Datasheet generated on " + Format(Now, "dd-MM-yyyy - HH:mm")
 
-        Dim myVMAJOR As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
+        Dim myVersionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
         ' GetExecutingAssembly is the assembly holding this report, which need not be the
         ' executable, so this can differ from the file version printed below.
@@ -162,7 +162,7 @@ Partial Public Class rptDataSheet_Winter_BP
 
         ' FileVersion is read from the executable's version resource, not from the assembly
         ' identity used above.
-        XrLblFileVersion.Text = "File version " + myVMAJOR.FileVersion
+        XrLblFileVersion.Text = "File version " + myVersionInfo.FileVersion
 
         XrLblProgramName.Text = "Program name " + Application.ProductName
 
