@@ -228,10 +228,7 @@ Friend Class GSExchanger
                         bCalc = False
                         'Calculate dBypMinSize to dBypMaxSize
                         Dim dBypSize As Double
-                        Dim mydB1 As Double = dBypMinSize
-                        Dim mydB2 As Double = dBypMaxSize
-                        Dim mydBS As Double = dBypStepSize
-                        For dBypSize = mydB1 To mydB2 Step mydBS
+                        For dBypSize = dBypMinSize To dBypMaxSize Step dBypStepSize
 
                             'check if the bypass button is checked
                             If mData.IBypass <> 0 Then
