@@ -20,7 +20,7 @@ Class Web_update
             Dim myFileStream As FileStream
 
 
-            MyWebRequest = DirectCast(WebRequest.Create(VersionFile.ToString), HttpWebRequest)
+            MyWebRequest = DirectCast(WebRequest.Create(VersionFile), HttpWebRequest)
             MyWebResponse = DirectCast(MyWebRequest.GetResponse(), HttpWebResponse)
             Dim MyStream As Stream = Nothing
             myFileStream = Nothing

@@ -17,7 +17,7 @@ Public Class frmWebUpdate
             Dim res As DialogResult = FolderBrowserDialog1.ShowDialog()
             If res = Windows.Forms.DialogResult.OK Then
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(frmWait), True, True, False)
-                Client.DownloadFile(Web_update.Downuri, FolderBrowserDialog1.SelectedPath.ToString & "\Setup_TS_update_" & Date.Today.ToShortDateString.Replace("/", "-") & ".zip")
+                Client.DownloadFile(Web_update.Downuri, FolderBrowserDialog1.SelectedPath & "\Setup_TS_update_" & Date.Today.ToShortDateString.Replace("/", "-") & ".zip")
             End If
 
         Catch ex As Exception
@@ -33,8 +33,8 @@ Public Class frmWebUpdate
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(frmWait), True, True, False)
-            Client.DownloadFile(Web_update.Downuri, My.Computer.FileSystem.SpecialDirectories.Temp.ToString & "\Setup_TS_update.zip")
-            Process.Start(My.Computer.FileSystem.SpecialDirectories.Temp.ToString & "\Setup_TS_update.zip")
+            Client.DownloadFile(Web_update.Downuri, My.Computer.FileSystem.SpecialDirectories.Temp & "\Setup_TS_update.zip")
+            Process.Start(My.Computer.FileSystem.SpecialDirectories.Temp & "\Setup_TS_update.zip")
             Application.DoEvents()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             Application.Exit()

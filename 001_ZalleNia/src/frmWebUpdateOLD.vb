@@ -14,7 +14,7 @@ Public Class frmWebUpdateOLD
 			If Dr = DialogResult.OK Then
 				Me.Cursor = Cursors.WaitCursor
 				Application.DoEvents()
-				Client.DownloadFile(Web_update.Downuri, FolderBrowserDialog1.SelectedPath.ToString & "\" & "Setup_TS_update_" & Date.Today.ToShortDateString.ToString.Replace("/", "-") & ".zip")
+				Client.DownloadFile(Web_update.Downuri, FolderBrowserDialog1.SelectedPath & "\" & "Setup_TS_update_" & Date.Today.ToShortDateString.Replace("/", "-") & ".zip")
 
 			End If
 		Catch ex As Exception
@@ -30,8 +30,8 @@ Public Class frmWebUpdateOLD
 
 	Private Sub btnAutoDownloadAndInstall_Click(sender As Object, e As EventArgs) Handles btnAutoDownloadAndInstall.Click
 		Try
-			Client.DownloadFile(Web_update.Downuri, My.Computer.FileSystem.SpecialDirectories.Temp.ToString & "\" & "Setup_TS_update.zip")
-			Process.Start(My.Computer.FileSystem.SpecialDirectories.Temp.ToString & "\" & "Setup_TS_update.zip")
+			Client.DownloadFile(Web_update.Downuri, My.Computer.FileSystem.SpecialDirectories.Temp & "\" & "Setup_TS_update.zip")
+			Process.Start(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & "Setup_TS_update.zip")
 			Application.DoEvents()
 			Application.Exit()
 		Catch ex As Exception
