@@ -3,7 +3,7 @@ Imports System.IO
 ''' <summary>
 ''' Engine start and end, and a calculation read back as the front end does.
 ''' </summary>
-Public Class EngineJobTests
+Public Class EngineServiceTests
 
     <Theory>
     <InlineData("", 9007)>
