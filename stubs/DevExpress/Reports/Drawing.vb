@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.Drawing (font, margins and paper kind of a report).
-' Own code written from the callers in 001_ZalleNia; not the vendor's library.
+' Own code written from the callers in ZalleNia; not the vendor's library.
 Namespace DevExpress.Drawing
 
     <Flags>

@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraPrinting (printing system and the layout values the report designers set).
-' Own code written from the callers in 001_ZalleNia; not the vendor's library.
+' Own code written from the callers in ZalleNia; not the vendor's library.
 Namespace DevExpress.XtraPrinting
 
     ''' <summary>Commands of the preview window; the program names them only by number.</summary>

@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraReports.UI (report, bands, labels, tables, pictures, print tool).
-' Own code written from the callers in 001_ZalleNia; not the vendor's library. Nothing is rendered
+' Own code written from the callers in ZalleNia; not the vendor's library. Nothing is rendered
 ' to a page: the preview lists the texts of the report's labels and table cells.
 Imports System.ComponentModel
 Imports DevExpress.XtraPrinting
