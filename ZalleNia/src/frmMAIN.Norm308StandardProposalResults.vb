@@ -19,9 +19,7 @@ Partial Public Class frmMAIN
     ''' results both fields show NC and CalculateError is set.
     ''' </summary>
     Private Sub ShowResult_Norm308()
-        Dim effZL1 As Double, effAL1 As Double, ptotZL1 As Double, ptotAL1 As Double, dpatZL1 As Double, dpatAL1 As Double, LuchtsnelheidZL1 As Double, LuchtsnelheidAL1 As Double
-        Dim effZL2 As Double, effAL2 As Double, ptotZL2 As Double, ptotAL2 As Double, dpatZL2 As Double, dpatAL2 As Double, LuchtsnelheidZL2 As Double, LuchtsnelheidAL2 As Double
-        Dim LuchtvoudigheidZL1 As Double, LuchtvoudigheidAL1 As Double, LuchtvoudigheidZL2 As Double, LuchtvoudigheidAL2 As Double
+        Dim ptotZL1 As Double
 
         Dim iTotalResults As Integer
         iTotalResults = oInterface.NumberOfResults
@@ -76,10 +74,6 @@ Partial Public Class frmMAIN
     ''' and o_dpatal2. The lookup and conversion follow the same rules as in ShowResult_Norm308.
     ''' </summary>
     Private Sub ShowResult_StandardCondition()
-        Dim effZL1 As Double, effAL1 As Double, ptotZL1 As Double, ptotAL1 As Double, dpatZL1 As Double, dpatAL1 As Double, LuchtsnelheidZL1 As Double, LuchtsnelheidAL1 As Double
-        Dim effZL2 As Double, effAL2 As Double, ptotZL2 As Double, ptotAL2 As Double, dpatZL2 As Double, dpatAL2 As Double, LuchtsnelheidZL2 As Double, LuchtsnelheidAL2 As Double
-        Dim LuchtvoudigheidZL1 As Double, LuchtvoudigheidAL1 As Double, LuchtvoudigheidZL2 As Double, LuchtvoudigheidAL2 As Double
-
         Dim iTotalResults As Integer
         iTotalResults = oInterface.NumberOfResults
 
@@ -146,10 +140,6 @@ Partial Public Class frmMAIN
             Dim AirDensityZomerRefTemp As Double
             AirDensityZomerRefTemp = AirDensity(txtBarometricPressure.Text, _ProgramSettings.AirdensityZomerRefTemp)
 #End Region
-
-            Dim effZL1 As Double, effAL1 As Double, ptotZL1 As Double, ptotAL1 As Double, dpatZL1 As Double, dpatAL1 As Double, LuchtsnelheidZL1 As Double, LuchtsnelheidAL1 As Double
-            Dim effZL2 As Double, effAL2 As Double, ptotZL2 As Double, ptotAL2 As Double, dpatZL2 As Double, dpatAL2 As Double, LuchtsnelheidZL2 As Double, LuchtsnelheidAL2 As Double
-            Dim LuchtvoudigheidZL1 As Double, LuchtvoudigheidAL1 As Double, LuchtvoudigheidZL2 As Double, LuchtvoudigheidAL2 As Double
 
             Dim iTotalResults As Integer
             iTotalResults = oInterface.NumberOfResults
