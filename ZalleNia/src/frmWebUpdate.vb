@@ -3,7 +3,7 @@ Public Class frmWebUpdate
 
     Private Client As New Net.WebClient
 
-    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnBar_ToHomePage.Click
+    Private Sub btnBar_ToHomePage_Click(sender As Object, e As EventArgs) Handles btnBar_ToHomePage.Click
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
