@@ -69,11 +69,11 @@ Partial Public Class rptDataSheet_Summer
     ''' </summary>
     Private Sub rptDataSheet_BeforePrint(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
         XrLblExchanger_Type.Text = exchanger.Exchanger_Type & " - " & exchanger.Exchanger_Width.ToString
+        If XrPictureBox4.Image IsNot Nothing Then XrPictureBox4.Image.Dispose()
         ' InStr returns a position, converted here to Boolean, so any nonzero position counts as a
         ' match. The match is case-sensitive under the default Option Compare Binary, and "TST"
         ' anywhere in the type selects the TST picture and setting. Other types, including plain
         ' TS, fall to the Else branch.
-        If XrPictureBox4.Image IsNot Nothing Then XrPictureBox4.Image.Dispose()
         If InStr(exchanger.Exchanger_Type, "TST") Then
             ' The relative file name resolves against the current working directory, not the
             ' executable folder. A missing file throws FileNotFoundException, and the file stays

@@ -90,7 +90,7 @@ Partial Public Class rptDataSheet_Summer_BP
             XrPictureBox4.Image = Image.FromFile("TS_BP.PNG")
             XrTableCell_PressDiffOnDP.Text = "Influence of pressure difference on DP = " & My.Settings.InfluenceOfPressureDifferenceOnDP_TS.ToString & " Pa"
         End If
-        If oldImage IsNot Nothing AndAlso oldImage IsNot XrPictureBox4.Image Then oldImage.Dispose()
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         ' Non-string values are converted to text with the current culture, so decimal separators
         ' follow the machine settings.
