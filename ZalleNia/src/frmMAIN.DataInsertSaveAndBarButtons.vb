@@ -202,7 +202,7 @@ Partial Public Class frmMAIN
             Dim sContent As New Text.StringBuilder()
 
             Dim MyStrDataTable As DataTable
-            MyStrDataTable = Nothing
+            MyStrDataTable = grdInput.DataSource
 
             For Each row As DataRow In MyStrDataTable.Rows
                 Dim rValue = row.Item(1)

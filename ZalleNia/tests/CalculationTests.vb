@@ -93,6 +93,25 @@ Public Class CalculationTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Saving to a file that exists already: the file is replaced by the input fields as
+    ''' "field=value" pairs.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveToFileReplacesTheFileWithTheInputFields()
+        Using oForm As frmMAIN = NewInputForm()
+            Calculate(oForm, frmMAIN.CalculationType.NORMAL)
+            Dim sFile As String = IO.Path.GetTempFileName()
+            Dim lShown As List(Of String()) = CloseDialogsWhile(Sub() CallPrivate(oForm, "SaveToFile", sFile))
+            Dim sSaved As String = IO.File.ReadAllText(sFile)
+            IO.File.Delete(sFile)
+
+            Assert.Empty(lShown)
+            Assert.Contains("I_Serie=TS;", sSaved)
+            Assert.Contains("I_PTLen=1200", sSaved)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub En308FillsTheNormBoxes()
         Using oForm As frmMAIN = NewInputForm()
